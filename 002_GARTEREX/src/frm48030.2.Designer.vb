@@ -1,0 +1,7 @@
+Partial Class frm48030
+    Inherits System.Windows.Forms.Form
+
+#Region " Windows Form Designer generated code "
+#End Region
+
+End Class

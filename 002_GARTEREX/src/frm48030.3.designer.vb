@@ -1,0 +1,4 @@
+Partial Class frm48030
+	Inherits System.Windows.Forms.Form
+
+End Class
