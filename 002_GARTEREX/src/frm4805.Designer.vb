@@ -1,4 +1,4 @@
-Partial Class frm4805
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> Partial Class frm4805
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.

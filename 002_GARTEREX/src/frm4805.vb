@@ -3,7 +3,8 @@ Public Class frm4805
 #Region "   ** Form Events **"
     Private Sub frm4805_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         SetFormLanguage()
-        SetSummaryValues()
+        ' No return type is chosen when the form opens; the totals show once the user picks one.
+        If FType.RBLValue <> Nothing Then SetSummaryValues()
     End Sub
 
     ''' <summary>
@@ -46,8 +47,8 @@ Public Class frm4805
         Dim strF480F As Char
 
         ' Keep this mapping in step with the radio button Tags 1, 2, 3 and the same mapping in
-        ' cmdPrint_Click. With no type chosen, as on load, no case matches and strF480F keeps its
-        ' default Char value.
+        ' cmdPrint_Click. With no type chosen no case matches and strF480F keeps its default Char
+        ' value.
         Select Case FType.RBLValue
             Case 1
                 strF480F = "A"

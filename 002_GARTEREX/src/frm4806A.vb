@@ -318,7 +318,7 @@ ValidateCurrency_Err:
                 ' SSN.
                 dvFindForm.Sort = PrimaryKey
                 RowIndex = dvFindForm.Find(CLng(F4806ID.Text))
-                DS.Tables(FormTable).Rows(RowIndex).Delete()
+                dvFindForm(RowIndex).Delete()
                 ' The delete is written to the database at once, not on close.
                 SaveChanges()
                 SetCurrentPosition()

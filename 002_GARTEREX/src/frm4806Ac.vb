@@ -275,7 +275,7 @@ SomeError:
             ' Find searches the sort column, so Sort must be set to the key before calling it.
             view1.Sort = "F4806IDc"
             pos = view1.Find(FilterF4806ID)
-            Me.BindingContext(AmendedDS, FormTable).Position = pos
+            Me.BindingContext(AmendedDS, FormTable).Position = AmendedDS.Tables(0).Rows.IndexOf(view1(pos).Row)
         End If
     End Sub
     Private Sub SetUnboundControls()

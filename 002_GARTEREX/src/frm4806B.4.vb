@@ -248,7 +248,7 @@ Partial Public Class frm4806B
                 lngRow = dvView.Find(CLng(Me.F4806ID.Text))
 
                 'delete the row if there is no error...
-                DS.Tables(FormTable).Rows(lngRow).Delete()
+                dvView(lngRow).Delete()
                 'This sub updates the dataset and the datatable
                 SaveChanges()
                 'Set the current position

@@ -320,11 +320,10 @@ Trap:
             ThisRecord = 0
             Dim myView As New DataView(AmendedDS.Tables(0))
             myView.Sort = "F4806IDc"
-            ' Find returns an index in the view sorted by F4806IDc, or -1 when no row has that
-            ' key. It matches the binding position only when the table's rows are already in key
-            ' order.
+            ' Find returns an index in the view sorted by F4806IDc; the binding position is that
+            ' row's index in the table.
             ThisRecord = myView.Find(FilterF4806ID)
-            BindingContext(AmendedDS, FormTable).Position = CInt(ThisRecord)
+            BindingContext(AmendedDS, FormTable).Position = AmendedDS.Tables(0).Rows.IndexOf(myView(ThisRecord).Row)
         End If
     End Sub
     Private Sub SetUnboundControls()
@@ -411,7 +410,7 @@ Trap:
         Dim AmendedPV As CrystalDecisions.Shared.ParameterValues
         AmendedPV = New CrystalDecisions.Shared.ParameterValues
         DSComp = Create_tblEntityInfoDS()
-        DSComp = PopulateDataset(DSComp, GenerateSQLStatement("tblEntityInfo"))
+        DSComp = PopulateDatasetRpt(DSComp, GenerateSQLStatement("tblEntityInfo"))
         FilteredRecordToPrint()
         ThisParamDV.Value = True
         AmendedPV.Add(ThisParamDV)

@@ -77,7 +77,7 @@ Partial Public Class frm4806C
         Me.lbl5 = New System.Windows.Forms.Label
         Me.lbl4 = New System.Windows.Forms.Label
         Me.lblTitle4 = New System.Windows.Forms.Label
-        Me.VALRENOContextMenu = New System.Windows.Forms.ContextMenu
+        Me.CEGContextMenu = New System.Windows.Forms.ContextMenu
         Me.lblTitle3 = New System.Windows.Forms.Label
         Me.lblTitle2 = New System.Windows.Forms.Label
         Me.lblBankAcctNum = New System.Windows.Forms.Label
@@ -96,8 +96,8 @@ Partial Public Class frm4806C
         Me.lblTitle5 = New System.Windows.Forms.Label
         Me.lblControl = New System.Windows.Forms.Label
         Me.lblSSN2 = New System.Windows.Forms.Label
-        Me.VALRENOError = New System.Windows.Forms.ErrorProvider
-        Me.VALRENOToolTip = New System.Windows.Forms.ToolTip(Me.components)
+        Me.CEGError = New System.Windows.Forms.ErrorProvider
+        Me.CEGToolTip = New System.Windows.Forms.ToolTip(Me.components)
         Me.Ammended = New System.Windows.Forms.TextBox
         Me.PayeeSocialSecurity = New System.Windows.Forms.TextBox
         Me.SuspendLayout()
@@ -961,10 +961,10 @@ Partial Public Class frm4806C
         Me.lblSSN2.TabIndex = 151
         Me.lblSSN2.Text = "o Ident. Patronal"
         '
-        'VALRENOError
+        'CEGError
         '
-        Me.VALRENOError.BlinkStyle = System.Windows.Forms.ErrorBlinkStyle.NeverBlink
-        Me.VALRENOError.ContainerControl = Me
+        Me.CEGError.BlinkStyle = System.Windows.Forms.ErrorBlinkStyle.NeverBlink
+        Me.CEGError.ContainerControl = Me
         '
         'Ammended
         '
@@ -996,7 +996,7 @@ Partial Public Class frm4806C
         Me.AutoScaleBaseSize = New System.Drawing.Size(6, 14)
         Me.AutoScroll = True
         Me.ClientSize = New System.Drawing.Size(626, 579)
-        Me.ContextMenu = Me.VALRENOContextMenu
+        Me.ContextMenu = Me.CEGContextMenu
         Me.Controls.Add(Me.PayeeSocialSecurity)
         Me.Controls.Add(Me.Ammended)
         Me.Controls.Add(Me.EFiled)

@@ -354,7 +354,7 @@ ERR_Renamed:
 
                 DeletePosition = DVLocal.Find(CLng(F4806ID.Text))
 
-                DS.Tables(FormTable).Rows(CInt(DeletePosition)).Delete()
+                DVLocal(CInt(DeletePosition)).Delete()
                 ' The delete is written to the database at once, not on the next save.
                 SaveChanges()
                 SetCurrentPosition()

@@ -150,9 +150,6 @@ Partial Public Class frm4806C
     Friend WithEvents lblMunicipality As System.Windows.Forms.Label
     Friend WithEvents lblState As System.Windows.Forms.Label
     Friend WithEvents lblZipCode As System.Windows.Forms.Label
-    Friend WithEvents VALRENOContextMenu As System.Windows.Forms.ContextMenu
-    Friend WithEvents VALRENOToolTip As System.Windows.Forms.ToolTip
-    Friend WithEvents VALRENOError As System.Windows.Forms.ErrorProvider
 #End Region
 
 End Class

@@ -432,7 +432,7 @@ errHnd:
             ' called. Find returns -1 when no row has that key.
             DVData.Sort = "F4806IDc"
             indexDNC = DVData.Find(FilterF4806ID)
-            Me.BindingContext(AmendedDS, FormTable).Position = CInt(indexDNC)
+            Me.BindingContext(AmendedDS, FormTable).Position = AmendedDS.Tables(0).Rows.IndexOf(DVData(indexDNC).Row)
         End If
 
     End Sub

@@ -254,7 +254,7 @@ Partial Public Class frm499R2W2
                 DV1.Sort = PrimaryKey
                 ' CLng throws if F499R2W2ID does not hold a number.
                 Dim RowNum As Long = DV1.Find(CLng(F499R2W2ID.Text))
-                DS.Tables(FormTable).Rows(CInt(RowNum)).Delete()
+                DV1(CInt(RowNum)).Row.Delete()
                 ' This persists the deletion at once; there is no undo after the prompt.
                 SaveChanges()
                 SetCurrentPosition()

@@ -222,6 +222,7 @@ Partial Public Class frm499R2W2
                         BindingContext(DV).Position = CInt(CDbl(findrecord) - 1)
                         SetUnboundControls()
                         SetCurrentPosition()
+                        ComputeTotalWages()
                         FormatFields()
                         ReadOnlyScreen()
                     End If

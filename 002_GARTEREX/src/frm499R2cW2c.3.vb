@@ -23,8 +23,8 @@ Partial Public Class frm499R2cW2c
            Me.Menu_Utilidades = New System.Windows.Forms.MenuItem
            Me.Menu_Deshacer = New System.Windows.Forms.MenuItem
            Me.Menu_Calculadora = New System.Windows.Forms.MenuItem
-           Me.VALRENOError = New System.Windows.Forms.ErrorProvider
-           Me.VALRENOToolTip = New System.Windows.Forms.ToolTip(Me.components)
+           Me.CEGError = New System.Windows.Forms.ErrorProvider
+           Me.CEGToolTip = New System.Windows.Forms.ToolTip(Me.components)
            Me.lblYear = New System.Windows.Forms.Label
            Me.PayYearCorr = New System.Windows.Forms.TextBox
            Me.OperationCloseDateCorrTMP = New System.Windows.Forms.TextBox
@@ -263,14 +263,14 @@ Partial Public Class frm499R2cW2c
            Me.Menu_Calculadora.Index = 1
            Me.Menu_Calculadora.Text = "Calculadora"
            '
-           'VALRENOError
+           'CEGError
            '
-           Me.VALRENOError.BlinkStyle = System.Windows.Forms.ErrorBlinkStyle.NeverBlink
-           Me.VALRENOError.ContainerControl = Me
+           Me.CEGError.BlinkStyle = System.Windows.Forms.ErrorBlinkStyle.NeverBlink
+           Me.CEGError.ContainerControl = Me
            '
-           'VALRENOToolTip
+           'CEGToolTip
            '
-           Me.VALRENOToolTip.ShowAlways = True
+           Me.CEGToolTip.ShowAlways = True
            '
            'lblYear
            '

@@ -7,7 +7,7 @@ Partial Public Class frm499R2cW2c
 
 #Region " Methods and Functions "
 
-    Private Sub frm499R2W2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frm499R2W2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' The table name carries CNum as a suffix, e.g. CNum 1 gives tblF499R2cW2c1.
         FormTable = "tblF499R2cW2c" & CNum
@@ -89,7 +89,7 @@ Partial Public Class frm499R2cW2c
         End If
     End Sub
 
-    Private Sub frm499R2W2_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub frm499R2W2_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         ' Closing this form always opens a new main menu instance.
         Dim A As frmMainMenu = New frmMainMenu
         OpenForm(A)
@@ -104,11 +104,14 @@ Partial Public Class frm499R2cW2c
 
         ' Nothing is written for an existing correction.
         If FilterF499R2W2ID = 0 Then
-            ' The control number is set before EndCurrentEdit. If this box is bound, the number is
-            ' then pushed into the row that is copied below.
+            ' The control number is set before EndCurrentEdit. Each binding then writes its box
+            ' (the number included) into the row that is copied below.
             ControlNumberCorr.Text = GetNextControlNumber("W2c")
 
             ' Save changes
+            For Each B As Binding In Me.BindingContext(AmendedDS, FormTable).Bindings
+                B.WriteValue()
+            Next
             Me.BindingContext(AmendedDS, FormTable).EndCurrentEdit()
 
             ' Re-read table to DS
@@ -121,7 +124,7 @@ Partial Public Class frm499R2cW2c
             ' row there.
             fC = AmendedDS.Tables(0).Rows(0)
             ' The primary key column is skipped so the new row does not take the key of the edited
-            ' row. It is F499R2cW2cID when CNum is 1 and F496M1bZ3dASWdcg otherwise, matching the
+            ' row. It is F499R2cW2cID when CNum is 1 and F499R2cW2cIDCorr otherwise, matching the
             ' key chosen in BindControls.
             For Each C In AmendedDS.Tables(0).Columns
                 '***Add data values to each field except for the primary key (W2ID and W2IDcorr)
@@ -151,6 +154,7 @@ Partial Public Class frm499R2cW2c
                     C.DataBindings.Add(New Binding("Checked", AmendedDS, FormTable & "." & C.Name))
                 Else
                     C.DataBindings.Add(New Binding("Text", AmendedDS, FormTable & "." & C.Name))
+                    AddHandler C.DataBindings("Text").Parse, AddressOf ParseBoundText
                 End If
 
                 ' An existing correction opens read-only, so every bound field is disabled.
@@ -162,8 +166,9 @@ Partial Public Class frm499R2cW2c
             ElseIf C.Tag = IDTag Then
                 ' Only the key column for the current CNum is bound. The other ID box stays
                 ' unbound.
-                If (CNum = "1" And C.Name = "F499R2cW2cID") Or (CNum <> "1" And C.Name = "F496M1bZ3dASWdcg") Then
+                If (CNum = "1" And C.Name = "F499R2cW2cID") Or (CNum <> "1" And C.Name = "F499R2cW2cIDCorr") Then
                     C.DataBindings.Add(New Binding("Text", AmendedDS, FormTable & "." & C.Name))
+                    AddHandler C.DataBindings("Text").Parse, AddressOf ParseBoundText
                 End If
             End If
         Next
@@ -172,11 +177,22 @@ Partial Public Class frm499R2cW2c
         If FilterF499R2W2ID <> 0 Then
             I = 0
             Dim V As New DataView(AmendedDS.Tables(0))
-            V.Sort = IIf(CNum = 1, "F499R2cW2cID", "F496M1bZ3dASWdcg")
+            V.Sort = IIf(CNum = 1, "F499R2cW2cID", "F499R2cW2cIDCorr")
             ' Find depends on the Sort set just above and returns -1 when the ID is not in the
             ' table.
             I = V.Find(FilterF499R2W2ID)
             Me.BindingContext(AmendedDS, FormTable).Position = I
+        End If
+    End Sub
+
+    ' A bound box hands its text back to a column that is not text: an empty box as no value, an
+    ' amount as shown on the form (thousands separators included) as a number.
+    Private Sub ParseBoundText(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If e.DesiredType Is GetType(String) Then Exit Sub
+        If e.Value = "" Then
+            e.Value = DBNull.Value
+        ElseIf e.DesiredType Is GetType(Decimal) Then
+            e.Value = CDec(e.Value)
         End If
     End Sub
 

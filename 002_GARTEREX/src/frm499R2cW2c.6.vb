@@ -333,24 +333,24 @@ Partial Public Class frm499R2cW2c
   Public Sub FilteredRecordToPrint()
     Dim strWhere As String
 
-    ' CNum "1" filters on F499R2cW2cID and any other value filters on F496M1bZ3dASWdcg. For
+    ' CNum "1" filters on F499R2cW2cID and any other value filters on F499R2cW2cIDCorr. For
     ' example, CNum "1" and ID text "42" give "F499R2cW2cID=42" against table "tblF499R2cW2c1".
     ' CLng raises an exception on non-numeric ID text.
-    strWhere = IIf(CNum = "1", "F499R2cW2cID", "F496M1bZ3dASWdcg") & "=" & CLng(IIf(CNum = "1", F499R2cW2cID.Text, F499R2cW2cIDCorr.Text))
+    strWhere = IIf(CNum = "1", "F499R2cW2cID", "F499R2cW2cIDCorr") & "=" & CLng(IIf(CNum = "1", F499R2cW2cID.Text, F499R2cW2cIDCorr.Text))
     DSW2Print = PopulateDatasetRpt(DSW2Print, GenerateSQLStatement("tblF499R2cW2c" & CStr(CNum), strWhere))
   End Sub
 
-  Private Sub Menu_Cerrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub Menu_Cerrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_Cerrar.Click
     Close()
   End Sub
 
-  Private Sub Menu_Deshacer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub Menu_Deshacer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_Deshacer.Click
     ' This only discards edits not yet committed. Anything already pushed by EndCurrentEdit is not
     ' undone here.
     BindingContext(AmendedDS, FormTable).CancelCurrentEdit()
   End Sub
 
-  Private Sub Menu_Calculadora_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub Menu_Calculadora_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_Calculadora.Click
     OpenCalculator()
   End Sub
 
@@ -495,7 +495,7 @@ Partial Public Class frm499R2cW2c
     txtBox.Text = UCase(txtBox.Text)
   End Sub
 
-  Private Sub CurrencyControl_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ReimbursedExpensesCorr.Validating, TaxWithheldCorr.Validating, RetirementFundCorr.Validating, ContCODAPlansCorr.Validating, SocSecWagesCorr.Validating, SocSecTaxWithheldCorr.Validating, MedWagesTipsCorr.Validating, MedTaxWithheldCorr.Validating, SocSecTipsCorr.Validating, UncSocSecTaxTipsCorr.Validating, UncMedTaxTipsCorr.Validating
+  Private Sub CurrencyControl_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles CostPensionAnnuityCorr.Validating, WagesCorr.Validating, CommissionsCorr.Validating, AllowancesCorr.Validating, TipsCorr.Validating, ReimbursedExpensesCorr.Validating, TaxWithheldCorr.Validating, RetirementFundCorr.Validating, ContCODAPlansCorr.Validating, SocSecWagesCorr.Validating, SocSecTaxWithheldCorr.Validating, MedWagesTipsCorr.Validating, MedTaxWithheldCorr.Validating, SocSecTipsCorr.Validating, UncSocSecTaxTipsCorr.Validating, UncMedTaxTipsCorr.Validating
 
     ValidateCurrency(sender, e)
 
@@ -514,7 +514,7 @@ Partial Public Class frm499R2cW2c
     End If
   End Sub
 
-  Private Sub VerifyNumeric_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+  Private Sub VerifyNumeric_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SocialSecurityNoCorr.KeyPress, SpouseSocSecNo.KeyPress, ZipCodeCorr.KeyPress, ZipCodeExtCorr.KeyPress
     ' Only digits and backspace, Chr(8), get through. A decimal point, a minus sign and spaces are
     ' rejected.
     If IsNumeric(e.KeyChar) Then
@@ -526,7 +526,7 @@ Partial Public Class frm499R2cW2c
     End If
   End Sub
 
-  Private Sub VerifyLetter_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+  Private Sub VerifyLetter_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles CityCorr.KeyPress, StateCorr.KeyPress
     ' Any non-digit key passes, including punctuation and space. Digits are rejected.
     If Not IsNumeric(e.KeyChar) Then
       e.Handled = False
@@ -537,7 +537,7 @@ Partial Public Class frm499R2cW2c
     End If
   End Sub
 
-  Private Sub lkbDate_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+  Private Sub lkbDate_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lkbDate.LinkClicked
     'Copied
     If FilterF499R2W2ID = 0 Then
       ' Both dates are built month-first. CDate parses them with the current culture.

@@ -31,7 +31,7 @@ Public Class frm499R2cW2cEmployeeEdit
      Handles rbl499W2.CheckedChanged, rbl499W2Corr.CheckedChanged
         Dim ds As DataSet
         If rbl499W2.Checked Then
-            ds = PopulateDataset(ds, qryF499R2cW2c_ComboBox())
+            ds = PopulateDataset(ds, "SELECT tblF499R2cW2c1.F499R2cW2cID, tblF499R2cW2c1.SocialSecurityNoCorr AS SocialSecurityNo, [SurnameCorr] & ', ' + [FirstNameCorr] & ' ' & [MiddleNameCorr] AS NameW2 FROM tblF499R2cW2c1 ORDER BY SocialSecurityNoCorr")
             cbxF499R2W2ID.DataSource = ds.Tables(0)
             cbxF499R2W2ID.DisplayMember = ds.Tables(0).Columns("F499R2cW2cID").ToString
         End If

@@ -185,11 +185,11 @@ Module modQueryDefinitions
 
     Public Function qryF499R2cW2c(ByVal CorrNum As Integer) As String
         ' CorrNum becomes the {0} suffix, so 1 reads tblF499R2cW2c1 and 2 reads tblF499R2cW2c2.
-        ' The first table's key is F499R2cW2cID and any other's is F496M1bZ3dASWdcg, matching what
+        ' The first table's key is F499R2cW2cID and any other's is F499R2cW2cIDCorr, matching what
         ' the summary procedures count. Each amount takes the corrected value only when its flag
         ' is True, otherwise the value as first reported.
         Return String.Format("CREATE PROCEDURE qryF499R2cW2c{0} AS SELECT tblF499R2cW2c{0}." & _
-                                                IIf(CorrNum = 1, "F499R2cW2cID", "F496M1bZ3dASWdcg") & _
+                                                IIf(CorrNum = 1, "F499R2cW2cID", "F499R2cW2cIDCorr") & _
                                                ",  iif(tblF499R2cW2c{0}.WagesFlag=True,tblF499R2cW2c{0}.WagesCorr,tblF499R2cW2c{0}.Wages) AS Wages, " & _
                                                "iif(tblF499R2cW2c{0}.CommissionsFlag=True,tblF499R2cW2c{0}.CommissionsCorr,tblF499R2cW2c{0}.Commissions) AS Commissions, " & _
                                                "iif(tblF499R2cW2c{0}.AllowancesFlag=True,tblF499R2cW2c{0}.AllowancesCorr,tblF499R2cW2c{0}.Allowances) AS Allowances, " & _
@@ -216,7 +216,7 @@ Module modQueryDefinitions
     Public Function qryF499R2W2Summary_SecondCorr() As String
         ' Every second correction is its latest level, so no exclusion join is needed. Needs
         ' qryF499R2cW2c2 to exist first.
-        Return "CREATE PROCEDURE qryF499R2W2Summary_SecondCorr AS SELECT Count(qryF499R2cW2c2.F496M1bZ3dASWdcg) AS TotalW2, " & _
+        Return "CREATE PROCEDURE qryF499R2W2Summary_SecondCorr AS SELECT Count(qryF499R2cW2c2.F499R2cW2cIDCorr) AS TotalW2, " & _
                     "Sum(qryF499R2cW2c2.Wages) AS Wages, Sum(qryF499R2cW2c2.Commissions) AS Commissions, Sum(qryF499R2cW2c2.Allowances) AS Allowances, " & _
                     "Sum(qryF499R2cW2c2.Tips) AS Tips, Sum(qryF499R2cW2c2.ReimbursedExpenses) AS ReimbursedExpenses, Sum(qryF499R2cW2c2.TaxWithheld) AS TaxWithheld, " & _
                     "Sum(qryF499R2cW2c2.RetirementFund) AS RetirementFund, Sum(qryF499R2cW2c2.ContCODAPlans) AS ContCODAPlans " & _

@@ -191,6 +191,7 @@ Module modRemoteData
     ''' </summary>
     Public Function MarkFilesCreated(ByVal strSSN As String, ByVal strPIN As String, ByVal intForm As Integer, ByVal ContactPerson As String, ByVal ContactPhone As String) As UserControlNumbers()
 
+        Dim ControlRanges() As UserControlNumbers
         Dim W2BeginningControlNumber As String
         Dim W2EndingControlNumber As String
         Dim BeginningControlNumber As String
@@ -228,52 +229,53 @@ Module modRemoteData
             Case 1
                 ' ReDim takes an upper bound, so this makes three elements. Only the first two are
                 ' set, and the last keeps default field values.
-                ReDim MarkFilesCreated(2)
+                ReDim ControlRanges(2)
                 ' Form IDs 98 and 99 share one range and differ only by prefix.
-                MarkFilesCreated(0).ControlFormID = 98
-                MarkFilesCreated(0).ControlPrefix = "A"
-                MarkFilesCreated(0).ControlFrom = BeginningControlNumber
-                MarkFilesCreated(0).ControlTo = EndingControlNumber
+                ControlRanges(0).ControlFormID = 98
+                ControlRanges(0).ControlPrefix = "A"
+                ControlRanges(0).ControlFrom = BeginningControlNumber
+                ControlRanges(0).ControlTo = EndingControlNumber
 
-                MarkFilesCreated(1).ControlFormID = 99
-                MarkFilesCreated(1).ControlPrefix = "B"
-                MarkFilesCreated(1).ControlFrom = BeginningControlNumber
-                MarkFilesCreated(1).ControlTo = EndingControlNumber
+                ControlRanges(1).ControlFormID = 99
+                ControlRanges(1).ControlPrefix = "B"
+                ControlRanges(1).ControlFrom = BeginningControlNumber
+                ControlRanges(1).ControlTo = EndingControlNumber
 
             Case 2
-                ReDim MarkFilesCreated(2)
-                MarkFilesCreated(0).ControlFormID = 3
+                ReDim ControlRanges(2)
+                ControlRanges(0).ControlFormID = 3
                 ' The W-2 entries, IDs 3 and 5, share the W-2 range and set no prefix.
-                MarkFilesCreated(0).ControlFrom = W2BeginningControlNumber
-                MarkFilesCreated(0).ControlTo = W2EndingControlNumber
+                ControlRanges(0).ControlFrom = W2BeginningControlNumber
+                ControlRanges(0).ControlTo = W2EndingControlNumber
 
-                MarkFilesCreated(1).ControlFormID = 5
-                MarkFilesCreated(1).ControlFrom = W2BeginningControlNumber
-                MarkFilesCreated(1).ControlTo = W2EndingControlNumber
+                ControlRanges(1).ControlFormID = 5
+                ControlRanges(1).ControlFrom = W2BeginningControlNumber
+                ControlRanges(1).ControlTo = W2EndingControlNumber
 
             Case 3
                 ' Upper bound 4 makes five elements; indexes 0 to 3 are filled and the last stays
                 ' at defaults.
-                ReDim MarkFilesCreated(4)
+                ReDim ControlRanges(4)
 
-                MarkFilesCreated(0).ControlFormID = 3
-                MarkFilesCreated(0).ControlFrom = W2BeginningControlNumber
-                MarkFilesCreated(0).ControlTo = W2EndingControlNumber
+                ControlRanges(0).ControlFormID = 3
+                ControlRanges(0).ControlFrom = W2BeginningControlNumber
+                ControlRanges(0).ControlTo = W2EndingControlNumber
 
-                MarkFilesCreated(1).ControlFormID = 5
-                MarkFilesCreated(1).ControlFrom = W2BeginningControlNumber
-                MarkFilesCreated(1).ControlTo = W2EndingControlNumber
+                ControlRanges(1).ControlFormID = 5
+                ControlRanges(1).ControlFrom = W2BeginningControlNumber
+                ControlRanges(1).ControlTo = W2EndingControlNumber
 
-                MarkFilesCreated(2).ControlFormID = 98
-                MarkFilesCreated(2).ControlPrefix = "A"
-                MarkFilesCreated(2).ControlFrom = BeginningControlNumber
-                MarkFilesCreated(2).ControlTo = EndingControlNumber
+                ControlRanges(2).ControlFormID = 98
+                ControlRanges(2).ControlPrefix = "A"
+                ControlRanges(2).ControlFrom = BeginningControlNumber
+                ControlRanges(2).ControlTo = EndingControlNumber
 
-                MarkFilesCreated(3).ControlFormID = 99
-                MarkFilesCreated(3).ControlPrefix = "B"
-                MarkFilesCreated(3).ControlFrom = BeginningControlNumber
-                MarkFilesCreated(3).ControlTo = EndingControlNumber
+                ControlRanges(3).ControlFormID = 99
+                ControlRanges(3).ControlPrefix = "B"
+                ControlRanges(3).ControlFrom = BeginningControlNumber
+                ControlRanges(3).ControlTo = EndingControlNumber
         End Select
+        Return ControlRanges
 
     End Function
 
@@ -501,6 +503,7 @@ Module modRemoteData
     ''' be kept in step.
     ''' </summary>
     Public Function GetControlNumbers(ByVal strSSN As String, ByVal strPIN As String, ByVal intForm As Integer) As UserControlNumbers()
+        Dim ControlRanges() As UserControlNumbers
 
         Dim W2BeginningControlNumber As String
         Dim W2EndingControlNumber As String
@@ -536,48 +539,49 @@ Module modRemoteData
         Select Case intForm
 
             Case 1
-                ReDim GetControlNumbers(2)
-                GetControlNumbers(0).ControlFormID = 98
-                GetControlNumbers(0).ControlPrefix = "A"
-                GetControlNumbers(0).ControlFrom = BeginningControlNumber
-                GetControlNumbers(0).ControlTo = EndingControlNumber
+                ReDim ControlRanges(2)
+                ControlRanges(0).ControlFormID = 98
+                ControlRanges(0).ControlPrefix = "A"
+                ControlRanges(0).ControlFrom = BeginningControlNumber
+                ControlRanges(0).ControlTo = EndingControlNumber
 
-                GetControlNumbers(1).ControlFormID = 99
-                GetControlNumbers(1).ControlPrefix = "B"
-                GetControlNumbers(1).ControlFrom = BeginningControlNumber
-                GetControlNumbers(1).ControlTo = EndingControlNumber
+                ControlRanges(1).ControlFormID = 99
+                ControlRanges(1).ControlPrefix = "B"
+                ControlRanges(1).ControlFrom = BeginningControlNumber
+                ControlRanges(1).ControlTo = EndingControlNumber
 
             Case 2
-                ReDim GetControlNumbers(2)
-                GetControlNumbers(0).ControlFormID = 3
-                GetControlNumbers(0).ControlFrom = W2BeginningControlNumber
-                GetControlNumbers(0).ControlTo = W2EndingControlNumber
+                ReDim ControlRanges(2)
+                ControlRanges(0).ControlFormID = 3
+                ControlRanges(0).ControlFrom = W2BeginningControlNumber
+                ControlRanges(0).ControlTo = W2EndingControlNumber
 
-                GetControlNumbers(1).ControlFormID = 5
-                GetControlNumbers(1).ControlFrom = W2BeginningControlNumber
-                GetControlNumbers(1).ControlTo = W2EndingControlNumber
+                ControlRanges(1).ControlFormID = 5
+                ControlRanges(1).ControlFrom = W2BeginningControlNumber
+                ControlRanges(1).ControlTo = W2EndingControlNumber
 
             Case 3
-                ReDim GetControlNumbers(4)
+                ReDim ControlRanges(4)
 
-                GetControlNumbers(0).ControlFormID = 3
-                GetControlNumbers(0).ControlFrom = W2BeginningControlNumber
-                GetControlNumbers(0).ControlTo = W2EndingControlNumber
+                ControlRanges(0).ControlFormID = 3
+                ControlRanges(0).ControlFrom = W2BeginningControlNumber
+                ControlRanges(0).ControlTo = W2EndingControlNumber
 
-                GetControlNumbers(1).ControlFormID = 5
-                GetControlNumbers(1).ControlFrom = W2BeginningControlNumber
-                GetControlNumbers(1).ControlTo = W2EndingControlNumber
+                ControlRanges(1).ControlFormID = 5
+                ControlRanges(1).ControlFrom = W2BeginningControlNumber
+                ControlRanges(1).ControlTo = W2EndingControlNumber
 
-                GetControlNumbers(2).ControlFormID = 98
-                GetControlNumbers(2).ControlPrefix = "A"
-                GetControlNumbers(2).ControlFrom = BeginningControlNumber
-                GetControlNumbers(2).ControlTo = EndingControlNumber
+                ControlRanges(2).ControlFormID = 98
+                ControlRanges(2).ControlPrefix = "A"
+                ControlRanges(2).ControlFrom = BeginningControlNumber
+                ControlRanges(2).ControlTo = EndingControlNumber
 
-                GetControlNumbers(3).ControlFormID = 99
-                GetControlNumbers(3).ControlPrefix = "B"
-                GetControlNumbers(3).ControlFrom = BeginningControlNumber
-                GetControlNumbers(3).ControlTo = EndingControlNumber
+                ControlRanges(3).ControlFormID = 99
+                ControlRanges(3).ControlPrefix = "B"
+                ControlRanges(3).ControlFrom = BeginningControlNumber
+                ControlRanges(3).ControlTo = EndingControlNumber
         End Select
+        Return ControlRanges
 
     End Function
 

@@ -561,6 +561,11 @@ Module modUtilities
 
     End Function
 
+    'Overload for the callers that give only the table name.
+    Public Function GenerateSQLStatement(ByVal TableName As String) As String
+        Return GenerateSQLStatement(TableName, Nothing)
+    End Function
+
     'Function created to generate a SQL statement at runtime. You can specify the return columns, uses a wildcard when omitted. It must to have a table and the rest are optional.  
     Public Function GenerateSQLStatement(ByVal TableName As String, ByVal WhereClause As String, ByVal ParamArray ColNames() As String) As String
         Dim sqlstmt As String
