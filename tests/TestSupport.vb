@@ -111,6 +111,8 @@ Public Module TestSupport
         SyncLock UiReady
             If UiThread IsNot Nothing Then Return
             Install()
+            ' The program runs in its users' culture (en-US), not the invariant one of a bare CI machine.
+            Globalization.CultureInfo.DefaultThreadCurrentCulture = New Globalization.CultureInfo("en-US")
             UiThread = New Thread(AddressOf UiLoop)
             UiThread.IsBackground = True
             UiThread.SetApartmentState(ApartmentState.STA)
@@ -127,6 +129,7 @@ Public Module TestSupport
     End Sub
 
     Private Sub UiLoop()
+        Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
         Marshaller = New Control()
         Marshaller.CreateControl()
         Dim handle As IntPtr = Marshaller.Handle

@@ -458,6 +458,7 @@ Partial Public Class frm4806B
             CreateNew()
             Exit Sub
         End If
+        Me.BindingContext(DV).ResumeBinding()
         BindControls()
 
         ' CurrencyManager clamps a position past the end to the last row, so this lands on the

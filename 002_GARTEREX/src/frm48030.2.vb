@@ -83,7 +83,7 @@ Partial Public Class frm48030
             ' Only direct children of the form whose Tag equals DataTag are bound. Each such
             ' control's Name must match a column of FormTable.
             If ctlCEGControl.Tag = DataTag Then
-                ctlCEGControl.DataBindings.Add(New Binding("Text", DS, FormTable & "." & ctlCEGControl.Name))
+                ctlCEGControl.DataBindings.Add(New Binding("Text", DS, FormTable & "." & ctlCEGControl.Name, False, DataSourceUpdateMode.OnPropertyChanged))
             End If
         Next
     End Sub

@@ -422,6 +422,8 @@ ValidateCurrency_Err:
                 ctlControl.Text = CurrentColumnValue
             End If
         Next
+        ' Cleared bindings stay on the view's manager under Mono: suspended, they leave the shown row alone.
+        BindingContext(DV).SuspendBinding()
 
         SocCont1.Text = "" : SocCont2.Text = "" : SocCont3.Text = ""
 
@@ -782,6 +784,7 @@ ValidateCurrency_Err:
             Exit Sub
         Else
             '******* Rebind Controls
+            BindingContext(DV).ResumeBinding()
             BindControls()
             ' The binding manager clamps an out-of-range position to the last row of the view.
             ' This lands on the last row in SSN order, which is not necessarily the row just

@@ -176,6 +176,8 @@ Partial Public Class frm4806B
                     ctlControl.Text = varData
                 End If
             Next
+            ' Cleared bindings stay on the view's manager under Mono: suspended, they leave the shown row alone.
+            Me.BindingContext(DV).SuspendBinding()
 
             Me.SocCont1.Text = ""
             Me.SocCont2.Text = ""

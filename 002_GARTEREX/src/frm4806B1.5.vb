@@ -89,7 +89,7 @@ Partial Public Class frm4806B1
             If Ctl.Tag = DataTag Then
                 ' Each tagged control binds its Text to the column with the same name in
                 ' FormTable, so control names must match column names.
-                Ctl.DataBindings.Add(New Binding("Text", DS, FormTable & "." & Ctl.Name))
+                Ctl.DataBindings.Add(New Binding("Text", DS, FormTable & "." & Ctl.Name, False, DataSourceUpdateMode.OnPropertyChanged))
             End If
         Next Ctl
     End Sub

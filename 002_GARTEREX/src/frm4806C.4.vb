@@ -443,6 +443,8 @@ ERR_Renamed:
                     c.Text = TempObj
                 End If
             Next c
+            ' Cleared bindings stay on the view's manager under Mono: suspended, they leave the shown row alone.
+            BindingContext(DV).SuspendBinding()
 
             ' SSN always starts empty, whatever its column default is.
             PayeeSocialSecurity.Text = ""

@@ -357,6 +357,7 @@ Partial Public Class frm4806C
             Exit Sub
         End If
 
+        BindingContext(DV).ResumeBinding()
         BindControls()
 
         ' Setting Position far past the end lands on the last row, because the binding manager

@@ -42,7 +42,7 @@
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.CancelButton = Me.cmdExit
-        Me.ClientSize = New System.Drawing.Size(408, 64)
+        Me.ClientSize = New System.Drawing.Size(408, 80)
         Me.ControlBox = False
         Me.Controls.Add(Me.cmdOpen)
         Me.Controls.Add(Me.cmdNew)

@@ -20,7 +20,8 @@ Module modElectronicFiling
         Return True
     End Function
 
-    'Prepares the W-2PR file on disk the same way (main menu). False means cancelled.
+    'Prepares the W-2PR file on disk the same way (main menu); with no W-2PR record (qryElectronicFiling_W2) there is
+    'nothing to write. False means cancelled.
     Public Function ElectronicFiling_W2() As Boolean
         Dim Folder As String
 
@@ -105,9 +106,9 @@ Module modElectronicFiling
 
         CreateSchemaFile(False, Folder, FileName, DS, FormType)
         For Each Line As String In IO.File.ReadAllLines(Folder & "\schema.ini")
-            If Line.StartsWith("Col") Then Layout.Add(Split(Mid(Line, InStr(Line, "=") + 1))) 'Name, Type, "Width", Width
+            If Line Like "Col#*" Then Layout.Add(Split(Mid(Line, InStr(Line, "=") + 1))) 'Name, Type, "Width", Width
         Next
-        IO.File.AppendAllText(Folder & "\schema.ini", ControlChars.CrLf & "Col" & (Layout.Count + 1) & "=ControlNumber Char Width 9")
+        IO.File.AppendAllText(Folder & "\schema.ini", ControlChars.CrLf & "Col" & (Layout.Count + 1) & "=ControlNumber Char Width 9" & ControlChars.CrLf)
         Layout.Add(Split("ControlNumber Char Width 9"))
 
         fileNum = FreeFile()

@@ -56,7 +56,7 @@ Namespace CrystalDecisions.CrystalReports.Engine
                 n += 1
                 fileName = baseName & "_" & n & ".txt"
             End While
-            File.WriteAllText(fileName, Render(), Encoding.UTF8)
+            File.WriteAllText(fileName, Render())
         End Sub
 
         Public Function Render() As String Implements CrystalDecisions.ReportSource.IReportSource.Render
