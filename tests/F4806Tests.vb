@@ -52,33 +52,42 @@ Public Class F4806Tests
                  For Each kv As KeyValuePair(Of String, String) In values
                      For Each c As Control In f.Controls.Find(kv.Key, True)
                          c.Text = kv.Value
+                         Leave(c)
                      Next
                  Next
-                 f.ValidateChildren()
              End Sub)
+    End Sub
+
+    ' Leaving a box: its Validating handlers run (the screen's own and the data binding's).
+    Private Shared Sub Leave(ByVal c As Control)
+        GetType(Control).GetMethod("OnValidating", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {New ComponentModel.CancelEventArgs()})
     End Sub
 
     Private Shared Sub Retype(ByVal f As Form, ByVal name As String)
         OnUi(Sub()
                  f.Controls("PayeeName").Text = name
-                 f.ValidateChildren()
+                 Leave(f.Controls("PayeeName"))
              End Sub)
     End Sub
 
-    Private Shared Function Open(ByVal formName As String) As Form
-        Return OnUi(Function()
-                        Dim f As Form = CType(Activator.CreateInstance(GetType(frm4806A).Assembly.GetType("GARTEREX." & formName)), Form)
-                        OpenForm(f)
-                        Return f
-                    End Function)
+    ' Opens a screen from the main menu, as a user does.
+    Private Shared Function FromMenu(ByVal item As String, ByVal formName As String) As Form
+        OnUi(Sub()
+                 Dim m As New frmMainMenu
+                 OpenForm(m)
+                 DirectCast(Part(m, item), MenuItem).PerformClick()
+             End Sub)
+        Return Shown(formName)
     End Function
 
+    ' The newest open screen of that name.
     Private Shared Function Shown(ByVal formName As String) As Form
         Return OnUi(Function()
+                        Dim found As Form = Nothing
                         For Each c As Form In frmMain.MdiChildren
-                            If c.GetType().Name = formName AndAlso Not c.IsDisposed Then Return c
+                            If c.GetType().Name = formName AndAlso c.Visible Then found = c
                         Next
-                        Return Nothing
+                        Return found
                     End Function)
     End Function
 
@@ -95,9 +104,9 @@ Public Class F4806Tests
 
     ' A new company file and the 480.6X screen with the two payees saved; the first save is tried with no name.
     Private Function EnterTwo(ByVal x As String) As Form
-        NewCompanyFile()
+        OnUi(Sub() NewCompanyFile())
         AppInfo.Language = SpaLang
-        Dim f As Form = Open("frm4806" & x)
+        Dim f As Form = FromMenu("Menu4806" & x, "frm4806" & x)
         Answer()
         Type(f, AnaSSN, "", "1500")
         Press(f, "cmdSave")
@@ -167,30 +176,34 @@ Public Class F4806Tests
         OnUi(Sub() f.Dispose())
         Assert.True(OnUi(Function() ExecuteSQLStatement("UPDATE tblF4806" & x & " SET EFiled=True WHERE PayeeName='" & Ana & "'")))
 
-        Dim pick As Form = Open("frm4806cEmployee")
+        Dim pick As Form = FromMenu("Menu4806cNew", "frm4806cEmployee")
         OnUi(Sub() DirectCast(Part(pick, "rblF480" & x), RadioButton).Checked = True)
         Assert.Equal(Ana, OnUi(Function() DirectCast(Part(pick, "cbxProviderNameSearchCorr"), ComboBox).Text))
         Press(pick, "cmdContinue")
         Dim amend As Form = Shown("frm4806" & x & "c")
         Assert.Equal(Ana, OnUi(Function() amend.Controls("PayeeName").Text))
-        Type(amend, AnaSSN, Ana, "1600")
+        Type(amend, AnaSSN, Ana, "800")
+        Answer()
         Press(amend, "cmdSave")
-        Assert.Equal({Ana & "|1600"}, Stored("tblF4806" & x & "c"))
+        Assert.Equal({Ana & "|800"}, Stored("tblF4806" & x & "c"))
 
-        Dim view As Form = Open("frm4806cEmployeeEdit")
+        Dim view As Form = FromMenu("Menu4806cEdit", "frm4806cEmployeeEdit")
         OnUi(Sub() DirectCast(Part(view, "rblF480" & x), RadioButton).Checked = True)
         Press(view, "cmdContinue")
         amend = Shown("frm4806" & x & "c")
         Assert.Equal(Ana, OnUi(Function() amend.Controls("PayeeName").Text))
         Retype(amend, "ANA RIVERA SOTO")
         Press(amend, "cmdImprimir")
-        Assert.Equal({"ANA RIVERA SOTO|1600"}, Stored("tblF4806" & x & "c"))
+        Assert.Equal({"ANA RIVERA SOTO|800"}, Stored("tblF4806" & x & "c"))
         Dim text As String = LastPrint()
         Assert.Contains("Report: rpt4806" & x & vbCrLf, text)
         Assert.Contains("Amended: True", text)
         Assert.Contains("[tbl4806X] 1 row(s)", text)
         Assert.Contains("PayeeName=ANA RIVERA SOTO", text)
+        ' Saving after the print still writes the amendment table.
+        Retype(amend, "ANA RIVERA DE SOTO")
         Press(amend, "cmdSave")
+        Assert.Equal({"ANA RIVERA DE SOTO|800"}, Stored("tblF4806" & x & "c"))
     End Sub
 
     ' The amount rules as the screens call them (messages on, interest on line 5 for A, 6 for B/C).
@@ -222,9 +235,9 @@ Public Class F4806Tests
     ' The interest line on 480.6A is line 5: interest without a bank account is refused with its message.
     <Fact>
     Public Sub InterestWithoutBankAccountIsNotSaved()
-        NewCompanyFile()
+        OnUi(Sub() NewCompanyFile())
         AppInfo.Language = SpaLang
-        Dim f As Form = Open("frm4806A")
+        Dim f As Form = FromMenu("Menu4806A", "frm4806A")
         Type(f, AnaSSN, Ana, "1500")
         OnUi(Sub() f.Controls("F4806Paid05").Text = "75")
         Answer()

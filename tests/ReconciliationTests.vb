@@ -82,7 +82,7 @@ Public Class ReconciliationTests
         Enter(f.TaxPaid01, "-5")
         Assert.NotEqual("", OnUi(Function() f.CEGError.GetError(f.TaxPaid01)))
         Enter(f.TaxPaid01, "1000")
-        Dim info As String = OnUi(Function() f.CEGError.GetError(f.TaxPaid01) & "|" & f.TaxPaid01.Text & "|" & String.Join(";", Messages)) : Assert.True(info.StartsWith("|"), info)
+        Assert.Equal("", OnUi(Function() f.CEGError.GetError(f.TaxPaid01)))
         Enter(f.TaxWitheld01, "100")
         Enter(f.TaxDeposit01, "120")
         Enter(f.F4806B1_C5_L01, "120")
@@ -92,7 +92,7 @@ Public Class ReconciliationTests
         Assert.Equal(20D, Amount(f.CreditForward))
         FillAddress(f)
         Click(f.cmdSave)
-        Assert.Contains(SavedMessage(), Messages)
+        Assert.Equal(SavedMessage(), Assert.Single(Messages))
 
         Click(f.cmdCancel)
         f = Open(Of frm4806B1)(Function(m) m.Menu4806B1)
@@ -130,13 +130,13 @@ Public Class ReconciliationTests
         Enter(f.TaxDeposit01, "580")
         Enter(f.F48030_C3_L01, "580")
         Click(f.cmdSave)
-        Assert.Contains(SavedMessage(), Messages)
+        Assert.Equal(SavedMessage(), Assert.Single(Messages))
 
         Click(f.cmdCancel)
         f = Open(Of frm48030)(Function(m) m.Menu48030)
         Assert.Equal("Ponce", OnUi(Function() f.CodeTMP.Text))
         Assert.Equal("2834", OnUi(Function() f.IndustrialCode.Text))
-        Assert.Equal(580D, Amount(f.TaxDeposit01))
+        Assert.Equal(2000D, Amount(f.TaxPaid01))
 
         Dim printed As String = Print(f.cmdPrint)
         Assert.Contains("Report: rpt48030P1", printed)

@@ -67,8 +67,6 @@ Public Class frm4806A
 
         If cmdSave.Visible = True Or ValidateInformation = True Then
             SaveChanges()
-            If System.Windows.Forms.Form.ActiveForm.Visible = False Then
-			End If
 			OpenForm(New frmMainMenu)
         Else
             ' An invalid record keeps the form open so the errors can be corrected.

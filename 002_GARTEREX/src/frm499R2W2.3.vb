@@ -208,6 +208,9 @@ Partial Public Class frm499R2W2
                 ctrl.Text = CStr(DefVal)
             End If
         Next
+        ' Mono keeps a cleared binding listening to the view, so the view's bindings are held until
+        ' FinishSaving; otherwise DV.AddNew in cmdSave would blank the typed boxes.
+        BindingContext(DV).SuspendBinding()
 
         'Reset the check marks.
         SocCont1.Text = ""

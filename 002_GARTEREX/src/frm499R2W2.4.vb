@@ -316,6 +316,7 @@ Partial Public Class frm499R2W2
         If DV.Count = 0 Then
             CreateNew()
         Else
+            BindingContext(DV).ResumeBinding()
             ' Controls are rebound before moving, so the unbound controls and totals below read
             ' the new row.
             BindControls()
