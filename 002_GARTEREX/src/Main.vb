@@ -7,6 +7,7 @@ Public Class Main
     End Sub
 
     Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        AmountTextConverter.Register()
         GetDLLInfo()
         OpenForm(New frmCopyRight)
     End Sub

@@ -84,22 +84,10 @@ Partial Public Class frm48030
             ' control's Name must match a column of FormTable.
             If ctlCEGControl.Tag = DataTag Then
                 ctlCEGControl.DataBindings.Add(New Binding("Text", DS, FormTable & "." & ctlCEGControl.Name, False, DataSourceUpdateMode.OnPropertyChanged))
-                AddHandler ctlCEGControl.DataBindings("Text").Parse, AddressOf ParseBoundText
             End If
         Next
     End Sub
 
-    ' Each bound box hands its text back to its column as soon as it changes, as Save expects to
-    ' find it there. An amount column takes the text as CDec reads it (thousands separators
-    ' included), and text that is no amount yet as no value.
-    Private Sub ParseBoundText(ByVal sender As Object, ByVal e As ConvertEventArgs)
-        If e.DesiredType IsNot GetType(Decimal) Then Exit Sub
-        If IsNumeric(e.Value) Then
-            e.Value = CDec(e.Value)
-        Else
-            e.Value = DBNull.Value
-        End If
-    End Sub
     ''' <summary>
     ''' Rejects negative amounts and keeps focus on the box. Text CDec cannot read, including an
     ''' empty box, raises error 13 and becomes 0.00 so the field can still be left. A valid entry is

@@ -90,22 +90,10 @@ Partial Public Class frm4806B1
                 ' Each tagged control binds its Text to the column with the same name in
                 ' FormTable, so control names must match column names.
                 Ctl.DataBindings.Add(New Binding("Text", DS, FormTable & "." & Ctl.Name, False, DataSourceUpdateMode.OnPropertyChanged))
-                AddHandler Ctl.DataBindings("Text").Parse, AddressOf ParseBoundText
             End If
         Next Ctl
     End Sub
 
-    ' Each bound box hands its text back to its column as soon as it changes, as Save expects to
-    ' find it there. An amount column takes the text as CDec reads it (thousands separators
-    ' included), and text that is no amount yet as no value.
-    Private Sub ParseBoundText(ByVal sender As Object, ByVal e As ConvertEventArgs)
-        If e.DesiredType IsNot GetType(Decimal) Then Exit Sub
-        If IsNumeric(e.Value) Then
-            e.Value = CDec(e.Value)
-        Else
-            e.Value = DBNull.Value
-        End If
-    End Sub
     
     Private Sub ValidateCurrency(ByRef sender As Object, ByRef e As System.ComponentModel.CancelEventArgs)
         On Error GoTo ErrorHandler

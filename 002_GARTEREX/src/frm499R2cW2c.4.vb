@@ -154,7 +154,6 @@ Partial Public Class frm499R2cW2c
                     C.DataBindings.Add(New Binding("Checked", AmendedDS, FormTable & "." & C.Name))
                 Else
                     C.DataBindings.Add(New Binding("Text", AmendedDS, FormTable & "." & C.Name))
-                    AddHandler C.DataBindings("Text").Parse, AddressOf ParseBoundText
                 End If
 
                 ' An existing correction opens read-only, so every bound field is disabled.
@@ -168,7 +167,6 @@ Partial Public Class frm499R2cW2c
                 ' unbound.
                 If (CNum = "1" And C.Name = "F499R2cW2cID") Or (CNum <> "1" And C.Name = "F499R2cW2cIDCorr") Then
                     C.DataBindings.Add(New Binding("Text", AmendedDS, FormTable & "." & C.Name))
-                    AddHandler C.DataBindings("Text").Parse, AddressOf ParseBoundText
                 End If
             End If
         Next
@@ -185,16 +183,6 @@ Partial Public Class frm499R2cW2c
         End If
     End Sub
 
-    ' A bound box hands its text back to a column that is not text: an empty box as no value, an
-    ' amount as shown on the form (thousands separators included) as a number.
-    Private Sub ParseBoundText(ByVal sender As Object, ByVal e As ConvertEventArgs)
-        If e.DesiredType Is GetType(String) Then Exit Sub
-        If e.Value = "" Then
-            e.Value = DBNull.Value
-        ElseIf e.DesiredType Is GetType(Decimal) Then
-            e.Value = CDec(e.Value)
-        End If
-    End Sub
 
 #End Region
 

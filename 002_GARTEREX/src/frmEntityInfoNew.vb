@@ -37,7 +37,7 @@ Public Class frmEntityInfoNew
         ' not bound.
         For Each ctl As Control In Me.Controls
             If ctl.Tag = "Data" Then
-                ctl.DataBindings.Add(New Binding("Text", NewCompanyDS, "tblEntityInfo." & ctl.Name))
+                ctl.DataBindings.Add(New Binding("Text", NewCompanyDS, "tblEntityInfo." & ctl.Name, False, DataSourceUpdateMode.OnPropertyChanged))
             End If
         Next
         ' These bound boxes hold raw column values while the TMP controls show editable forms.
