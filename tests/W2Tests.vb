@@ -60,7 +60,7 @@ Public Class W2Tests
         Assert.Equal(GetTextLanguage("Please include the surnames.", "Favor de incluir los apellidos."), OnUi(Function() W2.CEGError.GetError(W2.Surname)))
         Assert.Equal(0, Stored("SELECT * FROM tblF499R2W2").Rows.Count)
         OnUi(Sub() W2.Surname.Text = "RIVERA")
-        OnUi(Sub() W2.cmdSave.PerformClick())
+        Click(W2.cmdSave)
         Enter("LUIS", "TORRES", "581000002", "20000")
         Dim rows As DataTable = Stored("SELECT * FROM tblF499R2W2 ORDER BY SocialSecurityNo")
         Assert.Equal(2, rows.Rows.Count)
@@ -77,11 +77,12 @@ Public Class W2Tests
         Enter("LUIS", "TORRES", "581000002", "20000")
         Click(W2.cmdFirst)
         OnUi(Sub()
-                 W2.Wages.Text = "31000"
+                 W2.Wages.Text = "31000" : W2.FirstName.Text = "ANITA"
                  W2.ValidateChildren()
              End Sub)
         Click(W2.cmdNext)
-        Assert.Equal(31000D, CDec(Stored("SELECT Wages FROM tblF499R2W2 WHERE Surname='RIVERA'").Rows(0)(0)))
+        Dim row As DataRow = Stored("SELECT * FROM tblF499R2W2 WHERE Surname='RIVERA'").Rows(0)
+        Assert.Equal("31000|ANITA", CDec(row("Wages")).ToString("0") & "|" & row("FirstName"))
         Assert.Equal(20000D, CDec(Stored("SELECT Wages FROM tblF499R2W2 WHERE Surname='TORRES'").Rows(0)(0)))
     End Sub
 
@@ -211,6 +212,7 @@ Public Class W2Tests
                  GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(r3.lblFirst, New Object() {New LinkLabelLinkClickedEventArgs(r3.lblFirst.Links(0))})
                  r3.BusinessAddress1.Text = "CALLE LUNA 5" : r3.BusinessMunicipality.Text = "PONCE"
                  r3.BusinessState.Text = "PR" : r3.BusinessZipCode.Text = "00731"
+                 r3.ValidateChildren()
              End Sub)
         Assert.Equal("3/15/2004", OnUi(Function() r3.OperStartingDateTMP.Text))
         Answer()

@@ -60,6 +60,7 @@ Public Class frm499R3
         Else
             OriginalAmended.Text = 0
         End If
+        OriginalAmended.DataBindings("Text").WriteValue()
 
         ' Opening the form writes to the database. EndCurrentEdit commits the recomputed
         ' OriginalAmended into the row, and UpdateDataset stores it.
@@ -280,6 +281,8 @@ ErrorHandler:
         ' failed attempt never changes the stored date.
         If ErrorsFound = 0 Then
             Me.OperStartingDate.Text = Me.OperStartingDateTMP.Text
+            ' Mono's EndCurrentEdit does not write a box set from code into the row.
+            Me.OperStartingDate.DataBindings("Text").WriteValue()
         End If
         ValidateInformation = ErrorsFound = 0
     End Function
