@@ -87,7 +87,6 @@ Partial Public Class frm48030
             End If
         Next
     End Sub
-
     ''' <summary>
     ''' Rejects negative amounts and keeps focus on the box. Text CDec cannot read, including an
     ''' empty box, raises error 13 and becomes 0.00 so the field can still be left. A valid entry is

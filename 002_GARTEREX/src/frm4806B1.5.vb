@@ -93,7 +93,6 @@ Partial Public Class frm4806B1
             End If
         Next Ctl
     End Sub
-
     
     Private Sub ValidateCurrency(ByRef sender As Object, ByRef e As System.ComponentModel.CancelEventArgs)
         On Error GoTo ErrorHandler

@@ -183,7 +183,6 @@ Partial Public Class frm499R2cW2c
         End If
     End Sub
 
-
 #End Region
 
 #Region " Validate Information "
