@@ -186,6 +186,7 @@ Public Class F4806Tests
         Answer()
         Press(amend, "cmdSave")
         Assert.Equal({Ana & "|800"}, Stored("tblF4806" & x & "c"))
+        Assert.True(OnUi(Function() ExecuteSQLStatement("UPDATE tblF4806" & x & "c SET EFiled=True")))
 
         Dim view As Form = FromMenu("Menu4806cEdit", "frm4806cEmployeeEdit")
         OnUi(Sub() DirectCast(Part(view, "rblF480" & x), RadioButton).Checked = True)
@@ -204,6 +205,8 @@ Public Class F4806Tests
         Retype(amend, "ANA RIVERA DE SOTO")
         Press(amend, "cmdSave")
         Assert.Equal({"ANA RIVERA DE SOTO|800"}, Stored("tblF4806" & x & "c"))
+        ' A changed amendment is to be filed again.
+        Assert.False(CBool(OnUi(Function() LookUpValue("EFiled", "tblF4806" & x & "c", "1=1"))))
     End Sub
 
     ' The amount rules as the screens call them (messages on, interest on line 5 for A, 6 for B/C).

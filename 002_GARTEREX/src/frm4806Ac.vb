@@ -261,7 +261,7 @@ SomeError:
             If ctrl.Tag = DataTag Or ctrl.Tag = PrimaryTag Then
                 ' The binding path is the table name plus the control name, so each tagged
                 ' control's Name must match a column of FormTable exactly.
-                ctrl.DataBindings.Add(New System.Windows.Forms.Binding("Text", AmendedDS, FormTable & "." & ctrl.Name))
+                ctrl.DataBindings.Add(New System.Windows.Forms.Binding("Text", AmendedDS, FormTable & "." & ctrl.Name, False, DataSourceUpdateMode.OnPropertyChanged))
             End If
         Next
 

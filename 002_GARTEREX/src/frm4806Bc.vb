@@ -312,7 +312,7 @@ Trap:
                 ' Each tagged control binds its Text to the column with the same name, so a
                 ' control's Name must equal its column name. Only direct children of the form are
                 ' visited.
-                ctl.DataBindings.Add(New Binding("Text", AmendedDS, FormTable & "." & ctl.Name))
+                ctl.DataBindings.Add(New Binding("Text", AmendedDS, FormTable & "." & ctl.Name, False, DataSourceUpdateMode.OnPropertyChanged))
             End If
         Next
         Dim ThisRecord As Long

@@ -414,7 +414,7 @@ errHnd:
             If ctrDNC.Tag = DataTag Or ctrDNC.Tag = PrimaryTag Then
 
                 'Notice the use of the Name property to construct the FormTable and the Control names
-                ctrDNC.DataBindings.Add(New Binding("Text", AmendedDS, FormTable & "." & ctrDNC.Name))
+                ctrDNC.DataBindings.Add(New Binding("Text", AmendedDS, FormTable & "." & ctrDNC.Name, False, DataSourceUpdateMode.OnPropertyChanged))
 
             End If
         Next ctrDNC
