@@ -10,17 +10,16 @@ Public Class F4806Tests
     Private Const Ana As String = "ANA RIVERA", AnaSSN As String = "581234567"
     Private Const Luis As String = "LUIS ORTIZ", LuisSSN As String = "312345678"
     Private NameMessage As String
-    Private ReadOnly Prints As String = IO.Path.Combine(ProgramDirectory, "Prints")
     Private ReadOnly Seen As New List(Of String)
 
     Public Sub New()
-        If IO.Directory.Exists(Prints) Then Seen.AddRange(IO.Directory.GetFiles(Prints))
+        Seen.AddRange(PrintFiles())
     End Sub
 
     ' The rendering the last print wrote (the stand-in printer writes one file a print).
     Private Function LastPrint() As String
         Dim found As String = Nothing
-        For Each p As String In IO.Directory.GetFiles(Prints)
+        For Each p As String In PrintFiles()
             If Not Seen.Contains(p) AndAlso (found Is Nothing OrElse IO.File.GetLastWriteTime(p) > IO.File.GetLastWriteTime(found)) Then found = p
         Next
         Assert.NotNull(found)

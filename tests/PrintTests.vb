@@ -19,12 +19,6 @@ Public Class PrintTests
              End Sub)
     End Sub
 
-    Private Shared Function PrintFiles() As List(Of String)
-        Dim folder As String = IO.Path.Combine(ProgramDirectory, "Prints")
-        If Not IO.Directory.Exists(folder) Then Return New List(Of String)
-        Return New List(Of String)(IO.Directory.GetFiles(folder, "rpt4806A_*.txt"))
-    End Function
-
     ' Picks the payee on the selection screen and presses Continue; the answer says whether to preview.
     Private Shared Sub ContinueWith(ByVal sel As frm4806SelectPrint, ByVal preview As MsgBoxResult)
         Answer(preview)
@@ -35,7 +29,7 @@ Public Class PrintTests
     <Fact>
     Public Sub PrintWritesTheReportWithItsParameterAndRows()
         NewCompanyWithPayee()
-        Dim before As List(Of String) = PrintFiles()
+        Dim before As List(Of String) = PrintFiles("rpt4806A")
         Dim sel As frm4806SelectPrint = OnUi(Function()
                                                  Dim f As New frm4806SelectPrint(Nothing, 1, 1)
                                                  OpenForm(f)
@@ -43,7 +37,7 @@ Public Class PrintTests
                                              End Function)
         ContinueWith(sel, MsgBoxResult.No)
 
-        Dim printed As List(Of String) = PrintFiles().FindAll(Function(p) Not before.Contains(p))
+        Dim printed As List(Of String) = PrintFiles("rpt4806A").FindAll(Function(p) Not before.Contains(p))
         Assert.Equal(1, printed.Count)
         Dim text As String = IO.File.ReadAllText(printed(0))
         Assert.Contains("Report: rpt4806A", text)

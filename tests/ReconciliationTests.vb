@@ -52,12 +52,10 @@ Public Class ReconciliationTests
 
     ' Clicks Print; returns what the print stand-in wrote (Prints/<report>_<time>.txt) meanwhile.
     Private Shared Function Print(ByVal button As Button) As String
-        Dim folder As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Prints")
-        IO.Directory.CreateDirectory(folder)
-        Dim before As New List(Of String)(IO.Directory.GetFiles(folder))
+        Dim before As List(Of String) = PrintFiles()
         Dim text As String = ""
         Click(button)
-        For Each file As String In IO.Directory.GetFiles(folder)
+        For Each file As String In PrintFiles()
             If Not before.Contains(file) Then text &= IO.File.ReadAllText(file)
         Next
         Return text

@@ -63,10 +63,12 @@ Public Module TestSupport
         Return result
     End Function
 
-    ' Lets the UI thread handle what is waiting (Load handlers, timers).
-    Public Sub Pump()
-        OnUi(Sub() Application.DoEvents())
-    End Sub
+    ' The renderings that the printer stand-in has written (Prints/ beside the program): of one report, or all.
+    Public Function PrintFiles(Optional ByVal report As String = "") As List(Of String)
+        Dim folder As String = IO.Path.Combine(ProgramDirectory, "Prints")
+        If Not IO.Directory.Exists(folder) Then Return New List(Of String)
+        Return New List(Of String)(IO.Directory.GetFiles(folder, If(report = "", "*.txt", report & "_*.txt")))
+    End Function
 
     ' Clears Messages and queues the answers for the next message boxes; a box with no queued
     ' answer gets OK (or Yes, where it has no OK).

@@ -126,15 +126,9 @@ Public Class W2Tests
         Assert.Equal("581", OnUi(Function() W2.SocCont1.Text))
     End Sub
 
-    Private Shared Function Prints(ByVal report As String) As List(Of String)
-        Dim folder As String = IO.Path.Combine(ProgramDirectory, "Prints")
-        If Not IO.Directory.Exists(folder) Then Return New List(Of String)
-        Return New List(Of String)(IO.Directory.GetFiles(folder, report & "_*.txt"))
-    End Function
-
     ' The one rendering of report printed since before was taken.
     Private Shared Function Printed(ByVal report As String, ByVal before As List(Of String)) As String
-        Dim found As List(Of String) = Prints(report).FindAll(Function(p) Not before.Contains(p))
+        Dim found As List(Of String) = PrintFiles(report).FindAll(Function(p) Not before.Contains(p))
         Assert.Equal(1, found.Count)
         Return IO.File.ReadAllText(found(0))
     End Function
@@ -144,7 +138,7 @@ Public Class W2Tests
         OpenW2()
         Enter("ANA", "RIVERA", "581000001", "30000")
         Enter("LUIS", "TORRES", "581000002", "20000")
-        Dim before As List(Of String) = Prints("rptW_2BC")
+        Dim before As List(Of String) = PrintFiles("rptW_2BC")
         Choose(W2.AllW2)
         Dim text As String = Printed("rptW_2BC", before)
         Assert.Contains("[tblF499R2W2] 2 row(s)", text)
@@ -167,7 +161,7 @@ Public Class W2Tests
         Choose(W2.SpecificW2)
         Assert.False(OnUi(Function() W2.Visible))
         Dim sel As frmW2SelectPrint = OpenForms(Of frmW2SelectPrint)().Find(Function(f) f.Visible)
-        Dim before As List(Of String) = Prints("rptW_2A")
+        Dim before As List(Of String) = PrintFiles("rptW_2A")
         Answer(MsgBoxResult.No)
         OnUi(Sub()
                  sel.rbCopySocSec.Checked = True
@@ -202,7 +196,7 @@ Public Class W2Tests
     End Sub
 
     <Fact>
-    Public Sub ReconciliationTakesItsDateFromTheCalendarSavesAndPrints()
+    Public Sub ReconciliationTakesItsDateFromTheCalendarSavesAndPrintFiles()
         Dim r3 As frm499R3 = OpenR3()
         WhenShown(Of frmCalendar)(Sub(cal)
                                       cal.Calendar.SetDate(New Date(2004, 3, 15))
@@ -221,7 +215,7 @@ Public Class W2Tests
         Dim row As DataRow = Stored("SELECT * FROM tblF499R3").Rows(0)
         Assert.Equal(New Date(2004, 3, 15), CDate(row("OperStartingDate")))
         Assert.Equal("PONCE", row("BusinessMunicipality"))
-        Dim before As List(Of String) = Prints("rpt499R_3")
+        Dim before As List(Of String) = PrintFiles("rpt499R_3")
         Click(r3.cmdPrint)
         Dim text As String = Printed("rpt499R_3", before)
         Assert.Contains("TotalW2=2", text)

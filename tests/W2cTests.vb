@@ -185,15 +185,13 @@ Public Class W2cTests
         NewCompanyWithFiledW2s()
         FirstCorrection()
         SecondCorrection()
-        Dim folder As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Prints")
-        IO.Directory.CreateDirectory(folder)
         For Each level As String() In {New String() {"rbl499W2", "B00000001"}, New String() {"rbl499W2Corr", "B00000002"}}
             Dim f As frm499R2cW2c = Pick(ViewPicker(), level(0), AnaSSN)
             For Each copy As KeyValuePair(Of MenuItem, String) In New Dictionary(Of MenuItem, String) From {
                     {f.SpecificW2, "rpt499R_2cW2cCopyBC"}, {f.EmpCopyW2, "rpt499R_2cW2cCopyD"}, {f.SocSecCopyW2, "rpt499R_2cW2cOriginal"}, {f.DHCopy, "rpt499R_2cW2cCopyA"}}
-                Dim before As New List(Of String)(IO.Directory.GetFiles(folder))
+                Dim before As List(Of String) = PrintFiles()
                 OnUi(Sub() copy.Key.PerformClick())
-                Dim printed As New List(Of String)(IO.Directory.GetFiles(folder))
+                Dim printed As List(Of String) = PrintFiles()
                 printed.RemoveAll(Function(p) before.Contains(p))
                 Dim page As String = IO.File.ReadAllText(Assert.Single(printed))
                 Assert.StartsWith("Report: " & copy.Value, page)
