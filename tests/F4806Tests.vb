@@ -208,6 +208,19 @@ Public Class F4806Tests
         Assert.False(CBool(OnUi(Function() LookUpValue("EFiled", "tblF4806" & x & "c", "1=1"))))
     End Sub
 
+    ' An exception in a screen's handler, handed on by the message loop, is shown and the program goes on.
+    <Fact>
+    Public Sub ExceptionInAHandlerIsShownAndTheScreenStays()
+        OnUi(Sub() NewCompanyFile())
+        Dim view As Form = FromMenu("Menu4806cEdit", "frm4806cEmployeeEdit")
+        OnUi(Sub() DirectCast(Part(view, "rblF480A"), RadioButton).Checked = True)
+        Dim failure As Exception = Assert.ThrowsAny(Of Exception)(Sub() Press(view, "cmdContinue"))
+        Answer()
+        OnUi(Sub() Application.OnThreadException(failure))
+        Assert.Equal(failure.Message, Assert.Single(Messages))
+        Assert.True(OnUi(Function() view.Visible))
+    End Sub
+
     ' The amount rules as the screens call them (messages on, interest on line 5 for A, 6 for B/C).
     <Fact>
     Public Sub AmountRules()

@@ -120,6 +120,23 @@ Public Class FilingTests
     End Sub
 
     <Fact>
+    Public Sub InternetSendOf4806AGivesTheServiceTheExactTotal()
+        Answer()
+        ' The boxes of lines 2-10 are 0.00 as the screen saves them, so the total is no Null.
+        OnUi(Sub()
+                 AddPayee("A", "581000002", "Rosa Diaz", 4750D, 0D)
+                 AddPayee("A", "581000003", "Juan Perez", 250D, 0D)
+                 AddPayee("A", "581000004", "Eva Soto", 1234.56D, 0D)
+                 ExecuteSQLStatement("UPDATE tblF4806A SET " & String.Join(", ", Enumerable.Range(2, 9).Select(Function(I) "F4806Paid" & I.ToString("00") & "=0")))
+             End Sub)
+        Click(EFMethod(True, False, False).cmdInternet)
+        Dim Store As New DataSet
+        Store.ReadXml(WSGARTEREX.WSGARTEREX.StorePath)
+        Dim Master As String = Store.Tables("Filings").Rows(Store.Tables("Filings").Rows.Count - 1)("Master")
+        Assert.Contains("<TotalAmountPaid>6334.56</TotalAmountPaid>", Master)
+    End Sub
+
+    <Fact>
     Public Sub W2FileIsWrittenWithControlNumbersFromTheMenu()
         Answer()
         Dim Folder As String = PickFolder()

@@ -81,6 +81,9 @@ Public Class ReconciliationTests
         Assert.NotEqual("", OnUi(Function() f.CEGError.GetError(f.TaxPaid01)))
         Enter(f.TaxPaid01, "1000")
         Assert.Equal("", OnUi(Function() f.CEGError.GetError(f.TaxPaid01)))
+        ' A text that is no amount becomes 0.00 when the box is left.
+        Enter(f.F4806B1_C3_L04, "1O")
+        Assert.Equal("0.00", OnUi(Function() f.F4806B1_C3_L04.Text))
         Enter(f.TaxWitheld01, "100")
         Enter(f.TaxDeposit01, "120")
         Enter(f.F4806B1_C5_L01, "120")
@@ -155,6 +158,9 @@ Public Class ReconciliationTests
         Assert.Equal(FormatCurrency(580D), OnUi(Function() f.txtAmountWithheld.Text))
         OnUi(Sub() f.RadioButton1.Checked = True)
         Assert.Equal("0", OnUi(Function() f.txtNumberDocuments.Text))
+        Answer()
+        Assert.Equal("", Print(f.cmdPrint))
+        Assert.Equal(GetTextLanguage("You don't have information to print this Form", "Usted no tiene información para imprimir este formulario."), Assert.Single(Messages))
 
         OnUi(Sub() f.RadioButton3.Checked = True)
         Dim printed As String = Print(f.cmdPrint)

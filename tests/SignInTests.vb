@@ -130,7 +130,9 @@ Public Class SignInTests
                                       Return p
                                   End Function)
         Dim Prefilled As String = Nothing
+        Dim Dialog As Form = Nothing
         WhenShown(Of frmLogin_Open)(Sub(f)
+                                        Dialog = f
                                         Prefilled = f.txtSSN.Text
                                         f.txtPIN.Text = SamplePIN
                                         f.cmdOK.PerformClick()
@@ -139,6 +141,7 @@ Public Class SignInTests
         Click(OnlyOne(Of frmCopyProtection_Open)().cmdOK)
 
         Assert.Equal(SampleEIN, Prefilled)
+        Assert.True(OnUi(Function() Dialog.IsDisposed))
         Assert.Single(OpenForms(Of frmMainMenu)())
         Assert.Equal(IO.Path.GetFullPath(Path), IO.Path.GetFullPath(AppInfo.DataPath & "\" & AppInfo.LastOpen & FileExtension))
         Assert.Equal(SampleEIN, Value("CompanyIDNumber", "tblEntityInfo"))

@@ -78,12 +78,54 @@ Public Class W2Tests
         Click(W2.cmdFirst)
         OnUi(Sub()
                  W2.Wages.Text = "31000" : W2.FirstName.Text = "ANITA"
+                 W2.SocCont3.Text = "0009" : W2.rb2.Checked = True
+                 W2.SocCony1.Text = "585" : W2.SocCony2.Text = "44" : W2.SocCony3.Text = "3321"
                  W2.ValidateChildren()
              End Sub)
         Click(W2.cmdNext)
         Dim row As DataRow = Stored("SELECT * FROM tblF499R2W2 WHERE Surname='RIVERA'").Rows(0)
-        Assert.Equal("31000|ANITA", CDec(row("Wages")).ToString("0") & "|" & row("FirstName"))
+        Assert.Equal("31000|ANITA|581000009|2|585443321", CDec(row("Wages")).ToString("0") & "|" & row("FirstName") & "|" & row("SocialSecurityNo") & "|" & row("CivilStatus") & "|" & row("SpouseSocSecNo"))
+        row = Stored("SELECT Wages, SocialSecurityNo FROM tblF499R2W2 WHERE Surname='TORRES'").Rows(0)
+        Assert.Equal("20000|581000002", CDec(row(0)).ToString("0") & "|" & row(1))
+    End Sub
+
+    <Fact>
+    Public Sub UndoBringsBackTheStoredValue()
+        OpenW2()
+        Enter("ANA", "RIVERA", "581000001", "30000")
+        Enter("LUIS", "TORRES", "581000002", "20000")
+        Click(W2.cmdLast)
+        OnUi(Sub()
+                 W2.Wages.Text = "50000"
+                 W2.ValidateChildren()
+             End Sub)
+        Choose(W2.Menu_Deshacer)
+        Assert.Equal(20000D, OnUi(Function() CDec(W2.Wages.Text)))
+        Click(W2.cmdFirst)
         Assert.Equal(20000D, CDec(Stored("SELECT Wages FROM tblF499R2W2 WHERE Surname='TORRES'").Rows(0)(0)))
+    End Sub
+
+    ' The items that Archivo shows when opened in the main window's menu (under Mono a copy of the screen's).
+    Private Function Offered() As String
+        Return OnUi(Function()
+                        Dim copy As MenuItem = W2.MergedMenu.MenuItems(0)
+                        GetType(MenuItem).GetMethod("OnPopup", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(copy, {EventArgs.Empty})
+                        Dim shown As New List(Of String)
+                        For Each item As MenuItem In copy.MenuItems
+                            If item.Visible Then shown.Add(item.Text.Replace("&", ""))
+                        Next
+                        Return String.Join("|", shown)
+                    End Function)
+    End Function
+
+    <Fact>
+    Public Sub ArchivoOffersAddAfterTheFirstSaveAndNoDeleteForAPendingRecord()
+        OpenW2()
+        Assert.Equal("Cerrar", Offered())
+        Enter("ANA", "RIVERA", "581000001", "30000")
+        Assert.Equal("Añadir|Eliminar|Cerrar", Offered())
+        Choose(W2.Archivo_Aniadir)
+        Assert.Equal("Cerrar", Offered())
     End Sub
 
     <Fact>

@@ -199,6 +199,7 @@ Public Class W2cTests
                 Assert.Contains("ControlNumberCorr=" & level(1), page)
                 Assert.Contains("CompanyName=" & SampleName, page)
             Next
+            OnUi(Sub() f.Menu_Deshacer.PerformClick())
             Click(f.cmdClose)
         Next
     End Sub

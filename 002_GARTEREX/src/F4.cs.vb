@@ -560,7 +560,7 @@ Partial Public Class frm4806B
         '   and we are in the same record the edit options will be
         '   enabled
         '*****************************************************************
-        Me.BindingContext(DV).CancelCurrentEdit()
+        UndoCurrentEdit(Me.BindingContext(DV))
     End Sub
 
     '* Menu Print *'

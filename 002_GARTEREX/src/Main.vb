@@ -8,8 +8,14 @@ Public Class Main
 
     Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         AmountTextConverter.Register()
+        AddHandler Application.ThreadException, AddressOf ShowException
         GetDLLInfo()
         OpenForm(New frmCopyRight)
+    End Sub
+
+    'An exception in a screen's handler is shown and the program goes on, as .NET's own error dialog lets it.
+    Private Shared Sub ShowException(ByVal sender As Object, ByVal e As System.Threading.ThreadExceptionEventArgs)
+        MsgBox(e.Exception.Message, MsgBoxStyle.Critical)
     End Sub
 
 End Class

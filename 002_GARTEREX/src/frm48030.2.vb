@@ -60,7 +60,7 @@ Partial Public Class frm48030
 
     Private Sub UndoChanges_Clicked(ByVal sender As Object, ByVal e As System.EventArgs)
         'Cancel changes made to the current record
-        Me.BindingContext(DS, FormTable).CancelCurrentEdit()
+        UndoCurrentEdit(Me.BindingContext(DS, FormTable))
     End Sub
 
     ''' <summary>

@@ -139,6 +139,7 @@ Partial Public Class frm48030
         If IndCodeForm.DialogResult = Windows.Forms.DialogResult.OK Then
             IndustrialCode.Text = IndCode
         End If
+        IndCodeForm.Dispose()
     End Sub
 
     Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
@@ -213,8 +214,7 @@ Partial Public Class frm48030
     End Sub
 
     Private Sub Menu_Deshacer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_Deshacer.Click
-        ' Undo discards only the edit still pending on the current row. Anything already pushed by
-        ' EndCurrentEdit, such as by a save, stays.
-        BindingContext(DS, FormTable).CancelCurrentEdit()
+        ' Undo brings back the current row as it was read or last saved.
+        UndoCurrentEdit(BindingContext(DS, FormTable))
     End Sub
 End Class

@@ -137,12 +137,12 @@ Public Class frm4805
         dc.DataType = GetType(Boolean)
         ds.Tables(0).Columns.Add(dc)
 
-        ds.Tables(0).Rows(0).Item("InfSelected") = FType.RBLValue
-        ds.Tables(0).Rows(0).Item("EFiled") = Filed
-
         If TableEmpty(ds) Then
             MsgBox(GetTextLanguage("You don't have information to print this Form", "Usted no tiene información para imprimir este formulario."), , GetTextLanguage("Warning", "Aviso al usuario"))
         Else
+            ds.Tables(0).Rows(0).Item("InfSelected") = FType.RBLValue
+            ds.Tables(0).Rows(0).Item("EFiled") = Filed
+
             rpt4805 = New rpt4805
 
             dsEntInfo = Create_tblEntityInfoDS()

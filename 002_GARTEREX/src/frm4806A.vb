@@ -108,7 +108,7 @@ Public Class frm4806A
     Private Sub UndoChanges_Clicked(ByVal sender As Object, ByVal e As System.EventArgs)
         ' Reverts uncommitted edits of the current row only. Changes already saved by navigation
         ' stay.
-        BindingContext(DV).CancelCurrentEdit()
+        UndoCurrentEdit(BindingContext(DV))
     End Sub
     Private Sub GotoRecord_Clicked(ByVal sender As Object, ByVal e As System.EventArgs)
         GoToRecord()
@@ -858,7 +858,7 @@ F4806Paid01.Validating, F4806Paid02.Validating, F4806Paid03.Validating, F4806Pai
     End Sub
 
     Private Sub MenuUndo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuUndo.Click
-        BindingContext(DV).CancelCurrentEdit()
+        UndoCurrentEdit(BindingContext(DV))
     End Sub
 
     Private Sub Specific4806A_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Specific4806A.Click

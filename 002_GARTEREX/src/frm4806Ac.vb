@@ -83,7 +83,7 @@ Public Class frm4806Ac
     End Sub
     Private Sub UndoChanges_Clicked(ByVal sender As Object, ByVal e As System.EventArgs)
         'Try Revert Changes
-        Me.BindingContext(AmendedDS, FormTable).CancelCurrentEdit()
+        UndoCurrentEdit(Me.BindingContext(AmendedDS, FormTable))
     End Sub
     Private Sub SaveChanges()
 
@@ -572,7 +572,7 @@ SomeError:
     End Sub
     Private Sub MenuUndo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuUndo.Click
         'Try Revert Changes
-        Me.BindingContext(AmendedDS, FormTable).CancelCurrentEdit()
+        UndoCurrentEdit(Me.BindingContext(AmendedDS, FormTable))
     End Sub
     Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Print4806A.Click
 

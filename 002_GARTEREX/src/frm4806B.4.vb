@@ -400,7 +400,7 @@ Err_Currency_Validating:
     'Method used when the user clicks on undo changes
     Private Sub UndoChanges_Clicked(ByVal sender As Object, ByVal e As EventArgs)
         ' Only bound fields revert; the three SSN boxes keep their typed text.
-        Me.BindingContext(DV).CancelCurrentEdit()
+        UndoCurrentEdit(Me.BindingContext(DV))
     End Sub
 
     'Method used when the user clicks on go to record

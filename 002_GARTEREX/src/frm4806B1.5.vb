@@ -68,7 +68,7 @@ Partial Public Class frm4806B1
     Private Sub UndoChanges_Clicked(ByVal sender As Object, ByVal e As System.EventArgs)
         ' This reverts only the pending edit of the current row. Changes already saved are not
         ' undone.
-        BindingContext(DS, FormTable).CancelCurrentEdit()
+        UndoCurrentEdit(BindingContext(DS, FormTable))
     End Sub
     Private Sub SaveChanges()
         ' EndCurrentEdit pushes the values in the controls into DS, so HasChanges can see edits

@@ -264,9 +264,8 @@ Partial Public Class frm4806B1
     End Sub
 
     Private Sub Menu_Deshacer_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuUndo.Click
-        ' Discards only the edit in progress on the current row. Changes already ended into DS
-        ' stay.
-        BindingContext(DS, FormTable).CancelCurrentEdit()
+        ' Brings back the current row as it was read or last saved.
+        UndoCurrentEdit(BindingContext(DS, FormTable))
 
     End Sub
 

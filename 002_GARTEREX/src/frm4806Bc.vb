@@ -73,8 +73,8 @@ Public Class frm4806Bc
     End Sub
 
     Private Sub UndoChanges_Clicked(ByVal sender As Object, ByVal e As EventArgs)
-        ' This discards edits to the current row that have not yet been ended.
-        BindingContext(AmendedDS, FormTable).CancelCurrentEdit()
+        ' This brings back the current row as it was read or last saved.
+        UndoCurrentEdit(BindingContext(AmendedDS, FormTable))
     End Sub
 
     Private Sub SaveChanges()
@@ -584,7 +584,7 @@ Trap:
     End Sub
 
     Private Sub MenuUndo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuUndo.Click
-        BindingContext(AmendedDS, FormTable).CancelCurrentEdit()
+        UndoCurrentEdit(BindingContext(AmendedDS, FormTable))
     End Sub
 
     Private Sub Print4806A_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Print4806A.Click

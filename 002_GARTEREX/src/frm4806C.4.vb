@@ -97,7 +97,7 @@ Partial Public Class frm4806C
     End Sub
 
     Private Sub UndoChanges_Clicked(ByVal sender As Object, ByVal e As System.EventArgs)
-        BindingContext(DV).CancelCurrentEdit()
+        UndoCurrentEdit(BindingContext(DV))
     End Sub
     Private Sub GotoRecord_Clicked(ByVal sender As Object, ByVal e As System.EventArgs)
         GoToRecord()

@@ -423,7 +423,7 @@ Partial Public Class frm4806C
 
     Private Sub MenuUndo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuUndo.Click
         ' Discards only the pending edits of the current row. Rows already saved stay unchanged.
-        Me.BindingContext(DV).CancelCurrentEdit()
+        UndoCurrentEdit(Me.BindingContext(DV))
     End Sub
 
     Private Sub Specific4806A_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Specific4806A.Click

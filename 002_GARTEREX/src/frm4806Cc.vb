@@ -113,13 +113,12 @@ Public Class frm4806Cc
     End Sub
 
     ''' <summary>
-    ''' CancelCurrentEdit restores the current row to its values before the pending edit. Edits
-    ''' already committed by EndCurrentEdit are not undone.
+    ''' Undo restores the current row to its values as read or last saved.
     ''' </summary>
     Private Sub UndoChanges_Clicked(ByVal sender As Object, ByVal e As EventArgs)
         'Clicking this menu will reset the value of the form's controls 
         '   Universal code
-        Me.BindingContext(AmendedDS, FormTable).CancelCurrentEdit()
+        UndoCurrentEdit(Me.BindingContext(AmendedDS, FormTable))
     End Sub
 
     Private Sub SaveChanges()
@@ -771,7 +770,7 @@ errHnd:
 
     Private Sub MenuUndo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuUndo.Click
         '   Universal code
-        Me.BindingContext(AmendedDS, FormTable).CancelCurrentEdit()
+        UndoCurrentEdit(Me.BindingContext(AmendedDS, FormTable))
     End Sub
 
     Private Sub Print4806A_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Print4806A.Click

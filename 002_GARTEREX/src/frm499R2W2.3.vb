@@ -87,7 +87,7 @@ Partial Public Class frm499R2W2
     Private Sub UndoChanges_Clicked(ByVal sender As Object, ByVal e As EventArgs)
         ' This reverts only bound fields. The split SSN boxes and radio buttons are not bound and
         ' keep what was typed.
-        BindingContext.Item(DV).CancelCurrentEdit()
+        UndoCurrentEdit(BindingContext.Item(DV))
     End Sub
     Private Sub GotoRecord_Clicked(ByVal sender As Object, ByVal e As EventArgs)
         GoToRecord()
@@ -95,6 +95,14 @@ Partial Public Class frm499R2W2
 
     Private Sub SaveChanges()
         'save current record
+        ' Each bound box, those that ValidateInformation fills by code included, is written into the row
+        ' inside one edit, so the view re-sorts by SocialSecurityNo only when the edit ends.
+        If DV.Count > 0 Then
+            CType(BindingContext.Item(DV).Current, DataRowView).BeginEdit()
+            For Each B As Binding In BindingContext.Item(DV).Bindings
+                B.WriteValue()
+            Next
+        End If
         BindingContext.Item(DV).EndCurrentEdit()
         UpdateDataset(DS, FormTable)
     End Sub

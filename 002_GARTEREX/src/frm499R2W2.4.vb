@@ -404,7 +404,7 @@ Partial Public Class frm499R2W2
 
     Private Sub Menu_Deshacer_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Menu_Deshacer.Click
         ' Only the pending edit on the current bound row is dropped.
-        BindingContext(DV).CancelCurrentEdit()
+        UndoCurrentEdit(BindingContext(DV))
     End Sub
 
     Private Sub SpecificW2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SpecificW2.Click

@@ -136,9 +136,9 @@ Partial Public Class frm499R2cW2c
 
             ' Update table
             UpdateDataset(DS, FormTable)
+            ' The new correction is stored, so AmendedDS is released. A saved correction that is only viewed keeps it.
+            AmendedDS = Nothing
         End If
-        ' AmendedDS is released whether or not a row was saved.
-        AmendedDS = Nothing
     End Sub
 
     Private Sub BindControls()

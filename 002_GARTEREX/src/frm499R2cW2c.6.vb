@@ -345,9 +345,8 @@ Partial Public Class frm499R2cW2c
   End Sub
 
   Private Sub Menu_Deshacer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_Deshacer.Click
-    ' This only discards edits not yet committed. Anything already pushed by EndCurrentEdit is not
-    ' undone here.
-    BindingContext(AmendedDS, FormTable).CancelCurrentEdit()
+    ' This brings back the current row as it was read or last saved.
+    UndoCurrentEdit(BindingContext(AmendedDS, FormTable))
   End Sub
 
   Private Sub Menu_Calculadora_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_Calculadora.Click
@@ -549,6 +548,7 @@ Partial Public Class frm499R2cW2c
       If frmCalendarDates.DialogResult = Windows.Forms.DialogResult.OK Then
         OperationCloseDateCorrTMP.Text = CalendarDay
       End If
+      frmCalendarDates.Dispose()
 
     End If
   End Sub

@@ -108,7 +108,7 @@ Public Class frm499R3
     End Sub
 
     Private Sub UndoChanges_Clicked(ByVal sender As Object, ByVal e As System.EventArgs)
-        Me.BindingContext(DS, FormTable).CancelCurrentEdit()
+        UndoCurrentEdit(Me.BindingContext(DS, FormTable))
     End Sub
 
     ''' <summary>
@@ -346,7 +346,7 @@ ErrorHandler:
     End Sub
 
     Private Sub MenuUndo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuUndo.Click
-        Me.BindingContext(DS, FormTable).CancelCurrentEdit()
+        UndoCurrentEdit(Me.BindingContext(DS, FormTable))
     End Sub
 
     ''' <summary>
@@ -393,5 +393,6 @@ ErrorHandler:
         If f.DialogResult = Windows.Forms.DialogResult.OK Then
             OperStartingDateTMP.Text = Format(CDate(CalendarDay), "M/d/yyyy")
         End If
+        f.Dispose()
     End Sub
 End Class

@@ -59,6 +59,7 @@ Module modRemoteData
 
         Dim dlgUserLogin As New frmLogin_Open(UseDefaultSSN)
         dlgUserLogin.ShowDialog()
+        dlgUserLogin.Dispose()
 
         AuthenticateFileOpen = UserAuth
 
@@ -68,6 +69,7 @@ Module modRemoteData
 
         Dim dlgUserLogin As New frmLogin_New
         dlgUserLogin.ShowDialog()
+        dlgUserLogin.Dispose()
 
         AuthenticateFileNew = UserAuth
 

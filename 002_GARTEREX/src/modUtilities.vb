@@ -153,6 +153,34 @@ Module modUtilities
     Public Sub OpenForm(ByVal frm As Form)
         frm.MdiParent = frmMain
         frm.Show()
+        ' Under Mono the main window shows copies of the screen's menu items: they take the shown or hidden state
+        ' of the screen's own items now and each time their menu opens.
+        If frm.Menu IsNot Nothing AndAlso frm.MergedMenu IsNot Nothing AndAlso frm.MergedMenu IsNot frm.Menu Then FollowMenu(frm.Menu, frm.MergedMenu, True)
+    End Sub
+
+    Private Sub FollowMenu(ByVal Items As Menu, ByVal Copies As Menu, ByVal Attach As Boolean)
+        For I As Integer = 0 To Math.Min(Items.MenuItems.Count, Copies.MenuItems.Count) - 1
+            Dim Item As MenuItem = Items.MenuItems(I), Copy As MenuItem = Copies.MenuItems(I)
+            Copy.Visible = Item.Visible
+            If Attach Then
+                AddHandler Copy.Popup, Sub() FollowMenu(Item, Copy, False)
+                FollowMenu(Item, Copy, True)
+            End If
+        Next
+    End Sub
+
+    'Undo (Deshacer): drops the pending edit of the current row. Under Mono the bound boxes write into a stored row
+    'with no edit begun, so the changes it has had since it was read or saved are rejected and the boxes read back.
+    Public Sub UndoCurrentEdit(ByVal Manager As BindingManagerBase)
+        Manager.CancelCurrentEdit()
+        If Manager.Position < 0 Then Exit Sub
+        Dim Row As DataRow = CType(Manager.Current, DataRowView).Row
+        If Row.RowState = DataRowState.Modified Then
+            Row.RejectChanges()
+            For Each B As Binding In Manager.Bindings
+                B.ReadValue()
+            Next
+        End If
     End Sub
 
     ' Get and Set the Path of the Directory where the program resides *******************************************************************

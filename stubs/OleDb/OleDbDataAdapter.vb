@@ -72,12 +72,35 @@ Namespace Global.System.Data.OleDb
         End Property
 
         Public Function Fill(ByVal dataSet As DataSet) As Integer
-            Return Inner.Fill(dataSet)
+            Fill = Inner.Fill(dataSet)
+            For Each table As DataTable In dataSet.Tables
+                AsCurrency(table)
+            Next
         End Function
 
         Public Function Fill(ByVal dataTable As DataTable) As Integer
-            Return Inner.Fill(dataTable)
+            Fill = Inner.Fill(dataTable)
+            AsCurrency(dataTable)
         End Function
+
+        ' The amounts are Currency in Jet, whose arithmetic (a SUM of amounts) is exact to four places; SQLite gives
+        ' such a result as a Double. A Double column here is such a result: it becomes Decimal, rounded to four places.
+        Private Shared Sub AsCurrency(ByVal table As DataTable)
+            For Each column As DataColumn In New ArrayList(table.Columns)
+                If column.DataType IsNot GetType(Double) Then Continue For
+                Dim exact As New DataColumn(Nothing, GetType(Decimal))
+                table.Columns.Add(exact)
+                For Each row As DataRow In table.Rows
+                    Dim unchanged As Boolean = row.RowState = DataRowState.Unchanged
+                    If Not row.IsNull(column) Then row(exact) = Math.Round(CDec(row(column)), 4)
+                    If unchanged Then row.AcceptChanges()
+                Next
+                Dim name As String = column.ColumnName, ordinal As Integer = column.Ordinal
+                table.Columns.Remove(column)
+                exact.ColumnName = name
+                exact.SetOrdinal(ordinal)
+            Next
+        End Sub
 
         Public Function Update(ByVal dataSet As DataSet, ByVal srcTable As String) As Integer
             Return Inner.Update(dataSet, srcTable)
