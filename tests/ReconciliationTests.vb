@@ -130,6 +130,10 @@ Public Class ReconciliationTests
         Enter(f.TaxWitheld01, "580")
         Enter(f.TaxDeposit01, "580")
         Enter(f.F48030_C3_L01, "580")
+        ' A text that is no amount in column 3 becomes 0.00, and the column's total is recomputed.
+        Enter(f.F48030_C3_L02, "2O0")
+        Assert.Equal("0.00", OnUi(Function() f.F48030_C3_L02.Text))
+        Assert.Equal(580D, Amount(f.TotalAmountDeposit))
         Click(f.cmdSave)
         Assert.Equal(SavedMessage(), Assert.Single(Messages))
 
@@ -166,6 +170,26 @@ Public Class ReconciliationTests
         Dim printed As String = Print(f.cmdPrint)
         Assert.Contains("Report: rpt4805", printed)
         Assert.Contains("InfSelected=3", printed)
+    End Sub
+
+    ' On a file with no employee and no payee, the three summary screens show 0.00 and close.
+    <Fact>
+    Public Sub SummaryScreensOpenWithZerosAndCloseOnAFileWithNoRows()
+        NewCompanyFile()
+        Answer()
+        Dim r3 As frm499R3 = Open(Of frm499R3)(Function(m) m.Menu499R3)
+        Assert.Equal("0|0.00|0.00", OnUi(Function() r3.TotalW2.Text & "|" & r3.F499R301.Text & "|" & r3.F499R305.Text))
+        OnUi(Sub() r3.MenuClose.PerformClick())
+        Dim b1 As frm4806B1 = Open(Of frm4806B1)(Function(m) m.Menu4806B1)
+        Assert.Equal(0D, Amount(b1.F4806B1_C1_L01))
+        Assert.Equal(0D, Amount(b1.TotalAmountWith))
+        OnUi(Sub() b1.MenuClose.PerformClick())
+        Dim f As frm48030 = Open(Of frm48030)(Function(m) m.Menu48030)
+        Assert.Equal(0D, Amount(f.F48030_C2_L10))
+        Assert.Equal(0D, Amount(f.TotalAmountPaid))
+        Assert.Equal(78, OnUi(Function() f.CodeTMP.Items.Count))
+        OnUi(Sub() f.Menu_Cerrar.PerformClick())
+        Assert.True(OnUi(Function() r3.IsDisposed AndAlso b1.IsDisposed AndAlso f.IsDisposed))
     End Sub
 
     ' frm4806B1 refuses to save while a monthly total differs from Part I, and marks both totals.

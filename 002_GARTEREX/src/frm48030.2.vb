@@ -191,8 +191,8 @@ ErrHandler:
         Dim DS As DataSet
         Dim DR As DataRow
         DS = PopulateDataset(DS, qrySummary_F48030)
-        ' Only the first summary row is read, so the query must return at least one row.
-        DR = DS.Tables(0).Rows(0)
+        ' Only the first summary row is read; with no 480.6C payee its totals read as 0.
+        DR = SummaryRow(DS)
         F48030_C1_L01.Text = FormatNumber(DR("SumOfF4806Paid01"), 2, , , )
         F48030_C1_L02.Text = FormatNumber(DR("SumOfF4806Paid02"), 2, , , )
         F48030_C1_L03.Text = FormatNumber(DR("SumOfF4806Paid03"), 2, , , )

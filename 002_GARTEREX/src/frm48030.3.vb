@@ -96,10 +96,11 @@ Partial Public Class frm48030
     End Sub
 
     ''' <summary>
-    ''' These lines recompute the deposit total without the currency check that the monthly columns
-    ''' get.
+    ''' These lines get the same currency check as the monthly columns, then recompute the deposit
+    ''' total.
     ''' </summary>
     Private Sub AmountDeposit_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles F48030_C3_L01.Validating, F48030_C3_L02.Validating, F48030_C3_L03.Validating, F48030_C3_L04.Validating, F48030_C3_L05.Validating, F48030_C3_L06.Validating, F48030_C3_L07.Validating, F48030_C3_L08.Validating, F48030_C3_L09.Validating, F48030_C3_L10.Validating
+        ValidateCurrency(sender, e)
         ComputeTotalDeposit()
     End Sub
 

@@ -207,8 +207,8 @@ ErrorHandler:
         Dim intCount As Short
 
         DS = PopulateDataset(DS, qrySummary_F4806B1)
-        ' The summary query must return at least one row, or this line fails.
-        Row = DS.Tables(0).Rows(0)
+        ' With no 480.6B payee the summary has no row, and its totals read as 0.
+        Row = SummaryRow(DS)
 
         Me.F4806B1_C1_L01.Text = FormatNumber(Row("SumOfF4806Paid01"), 2)
         Me.F4806B1_C1_L02.Text = FormatNumber(Row("SumOfF4806Paid02"), 2)

@@ -208,10 +208,10 @@ ErrorHandler:
         Dim DS As DataSet
         Dim Row As DataRow
 
-        ' The summary query is expected to return one row of totals. These boxes are display-only
-        ' and are never saved.
+        ' The summary query returns one row of totals, null with no employee, read as 0. These
+        ' boxes are display-only and are never saved.
         DS = PopulateDataset(DS, "SELECT * FROM qrySummary_F499R3")
-        Row = DS.Tables(0).Rows(0)
+        Row = SummaryRow(DS)
 
         TotalW2.Text = Row("TotalW2")
         F499R301.Text = FormatNumber(Row("TotalWages"), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)

@@ -66,6 +66,15 @@ Module modUtilities
         Return DS
     End Function
 
+    'First row of a summary query's Dataset; with no row, or a null sum, the summary reads as 0.
+    Public Function SummaryRow(ByVal DS As DataSet) As DataRow
+        If DS.Tables(0).Rows.Count = 0 Then DS.Tables(0).Rows.Add(DS.Tables(0).NewRow())
+        For Each Column As DataColumn In DS.Tables(0).Columns
+            If IsDBNull(DS.Tables(0).Rows(0)(Column)) Then DS.Tables(0).Rows(0)(Column) = 0
+        Next
+        Return DS.Tables(0).Rows(0)
+    End Function
+
     'Function created to populate a Dataset (Definition of the Dataset is done outside). *******************************************
     Public Function PopulateDatasetRpt(ByVal DS As DataSet, ByVal sqlCmd As String) As DataSet
         If Not DARpt Is Nothing Then DARpt.Dispose()
