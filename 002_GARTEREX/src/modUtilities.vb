@@ -70,7 +70,7 @@ Module modUtilities
     Public Function SummaryRow(ByVal DS As DataSet) As DataRow
         If DS.Tables(0).Rows.Count = 0 Then DS.Tables(0).Rows.Add(DS.Tables(0).NewRow())
         For Each Column As DataColumn In DS.Tables(0).Columns
-            If IsDBNull(DS.Tables(0).Rows(0)(Column)) Then DS.Tables(0).Rows(0)(Column) = 0
+            DS.Tables(0).Rows(0)(Column) = IsNull(DS.Tables(0).Rows(0)(Column), 0)
         Next
         Return DS.Tables(0).Rows(0)
     End Function
