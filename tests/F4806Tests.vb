@@ -262,11 +262,7 @@ Public Class F4806Tests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        OnUi(Sub()
-                 For Each c As Form In frmMain.MdiChildren
-                     c.Dispose()
-                 Next
-             End Sub)
+        DisposeScreens()
     End Sub
 
 End Class

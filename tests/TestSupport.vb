@@ -104,6 +104,15 @@ Public Module TestSupport
                     End Function)
     End Function
 
+    ' Disposes every screen left in the main window: a test class's teardown.
+    Public Sub DisposeScreens()
+        OnUi(Sub()
+                 For Each f As Form In frmMain.MdiChildren
+                     f.Dispose()
+                 Next
+             End Sub)
+    End Sub
+
     ' Clicks a button through its own Click handlers.
     Public Sub Click(ByVal button As Button)
         OnUi(Sub() button.PerformClick())

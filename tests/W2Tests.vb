@@ -11,11 +11,7 @@ Public Class W2Tests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        OnUi(Sub()
-                 For Each f As Form In frmMain.MdiChildren
-                     f.Dispose()
-                 Next
-             End Sub)
+        DisposeScreens()
     End Sub
 
     ' Opens the W-2 screen as the main menu does; on an empty file it starts on a new record.
