@@ -12,7 +12,8 @@ Public Class CustomGRBOX
 			Dim RdBtn As RadioButton
 			Dim i As Integer
 			For i = 0 To Me.Controls.Count - 1
-				RdBtn = Me.Controls(i)
+				RdBtn = TryCast(Me.Controls(i), RadioButton)
+				If RdBtn Is Nothing Then Continue For
 				' Returns the first checked button's tag; if none is checked, the property
 				' returns Nothing.
 				If RdBtn.Checked Then
@@ -25,7 +26,8 @@ Public Class CustomGRBOX
 			Dim RdBtn As RadioButton
 			Dim i As Integer
 			For i = 0 To Me.Controls.Count - 1
-				RdBtn = Me.Controls(i)
+				RdBtn = TryCast(Me.Controls(i), RadioButton)
+				If RdBtn Is Nothing Then Continue For
 				' Stops at the first button whose tag matches; if no tag matches, every button
 				' ends up unchecked.
 				If RdBtn.Tag = Value Then
