@@ -157,6 +157,8 @@ Partial Public Class frm4806B
                         ReportViewer.Database.Tables("tblEntityInfo").SetDataSource(DSComp.Tables(0))
                         ' One copy, not collated; a start and end page of 0 print every page.
                         ReportViewer.PrintToPrinter(1, False, 0, 0)
+                        ReportViewer.Close()
+                        ReportViewer.Dispose()
                     End If
                 Case "2"
                     '**** FORM 480.6B ****'
@@ -175,6 +177,8 @@ Partial Public Class frm4806B
                         ReportViewer.Database.Tables("tbl4806X").SetDataSource(DS.Tables(0))
                         ReportViewer.Database.Tables("tblEntityInfo").SetDataSource(DSComp.Tables(0))
                         ReportViewer.PrintToPrinter(1, False, 0, 0)
+                        ReportViewer.Close()
+                        ReportViewer.Dispose()
                     End If
                 Case "3"
                     '**** FORM 480.6C ****'
@@ -201,6 +205,8 @@ Partial Public Class frm4806B
                         ReportViewer.Database.Tables("tbl4806X").SetDataSource(DS3.Tables(0))
                         ReportViewer.Database.Tables("tblEntityInfo").SetDataSource(DSComp.Tables(0))
                         ReportViewer.PrintToPrinter(1, False, 0, 0)
+                        ReportViewer.Close()
+                        ReportViewer.Dispose()
                     End If
             End Select
 
@@ -226,7 +232,7 @@ Partial Public Class frm4806B
                 '***************************************************************
                 '   Validate that each Form has a record, if not do not print  *
                 '***************************************************************
-                If TableEmpty(DS) = True Then
+                If TableEmpty(DS3) = True Then
                     MsgBox(GetTextLanguage("You don't have employees for this Form", "Usted no tiene empleados para este formulario."), MsgBoxStyle.OkOnly, GetTextLanguage("Warning", "Aviso al usuario"))
                 Else
                     OpenReport("A")
@@ -318,13 +324,13 @@ Partial Public Class frm4806B
         '****************************************************
         Select Case FormType
             Case "A"
-                PopulateDatasetRpt(DS2, GenerateSQLStatement("tblF4806A"))
+                DS2 = PopulateDatasetRpt(Create_tblF4806DS("A"), GenerateSQLStatement("tblF4806A"))
                 frm.rpt = New rpt4806ADup
             Case "B"
-                PopulateDatasetRpt(DS2, GenerateSQLStatement("tblF4806B"))
+                DS2 = PopulateDatasetRpt(Create_tblF4806DS("B"), GenerateSQLStatement("tblF4806B"))
                 frm.rpt = New rpt4806BDup
             Case "C"
-                PopulateDatasetRpt(DS2, GenerateSQLStatement("tblF4806C"))
+                DS2 = PopulateDatasetRpt(Create_tblF4806DS("C"), GenerateSQLStatement("tblF4806C"))
                 frm.rpt = New rpt4806CDup
         End Select
 

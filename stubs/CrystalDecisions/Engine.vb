@@ -11,6 +11,7 @@ Imports CrystalDecisions.Shared
 Namespace CrystalDecisions.CrystalReports.Engine
 
     Public Class ReportDocument
+        Inherits System.ComponentModel.Component
         Implements CrystalDecisions.ReportSource.IReportSource
 
         Private ReadOnly ReportDatabase As New Database
@@ -57,6 +58,13 @@ Namespace CrystalDecisions.CrystalReports.Engine
                 fileName = baseName & "_" & n & ".txt"
             End While
             File.WriteAllText(fileName, Render())
+        End Sub
+
+        ' Lets go of the data the report was given; Dispose comes from Component.
+        Public Sub Close()
+            For Each table As Table In ReportDatabase.Tables.Items
+                table.Data = Nothing
+            Next
         End Sub
 
         Public Function Render() As String Implements CrystalDecisions.ReportSource.IReportSource.Render
