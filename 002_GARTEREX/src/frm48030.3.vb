@@ -199,9 +199,8 @@ Partial Public Class frm48030
 
     Private Sub Menu_Cerrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_Cerrar.Click
         BindingContext(DS, FormTable).EndCurrentEdit()
-        ' Only modified rows trigger the prompt. Rows that were added and never modified close
-        ' without asking.
-        If DS.HasChanges(DataRowState.Modified) Then
+        ' Modified rows and added rows trigger the prompt.
+        If DS.HasChanges(DataRowState.Modified Or DataRowState.Added) Then
             If MsgBox(GetTextLanguage("Do you want to save the changes made?", "¿Desea grabar los cambios?"), MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 SaveChanges()
                 MsgBox(GetTextLanguage("Changes saved succesfully!!!", "¡Cambios guardados exitosamente!"), MsgBoxStyle.Information, GetTextLanguage("Warning", "Aviso al Usuario"))
