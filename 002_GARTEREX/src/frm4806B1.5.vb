@@ -259,18 +259,28 @@ ErrorHandler:
     ''' current values.
     ''' </summary>
     Private Sub ComputeForm()
-        Dim e As System.ComponentModel.CancelEventArgs
+        Dim e As New System.ComponentModel.CancelEventArgs
 
-        Part1Line01_Validating(F4806B1_C1_L01, e)
-        Part1Line02_Validating(F4806B1_C1_L02, e)
-        Part1Line03_Validating(F4806B1_C1_L03, e)
-        Part1Line04_Validating(F4806B1_C1_L04, e)
-        Part1Line05_Validating(F4806B1_C1_L05, e)
-        Part1Line06_Validating(F4806B1_C1_L06, e)
-        Part1Line07_Validating(F4806B1_C1_L07, e)
-        Part1Line08_Validating(F4806B1_C1_L08, e)
-        Part1Line09_Validating(F4806B1_C1_L09, e)
-        Part1Line10_Validating(F4806B1_C1_L10, e)
+        ValidateCurrency(F4806B1_C3_L01, e)
+        Part1Line01_Validating(F4806B1_C5_L01, e)
+        ValidateCurrency(F4806B1_C3_L02, e)
+        Part1Line02_Validating(F4806B1_C5_L02, e)
+        ValidateCurrency(F4806B1_C3_L03, e)
+        Part1Line03_Validating(F4806B1_C5_L03, e)
+        ValidateCurrency(F4806B1_C3_L04, e)
+        Part1Line04_Validating(F4806B1_C5_L04, e)
+        ValidateCurrency(F4806B1_C3_L05, e)
+        Part1Line05_Validating(F4806B1_C5_L05, e)
+        ValidateCurrency(F4806B1_C3_L06, e)
+        Part1Line06_Validating(F4806B1_C5_L06, e)
+        ValidateCurrency(F4806B1_C3_L07, e)
+        Part1Line07_Validating(F4806B1_C5_L07, e)
+        ValidateCurrency(F4806B1_C3_L08, e)
+        Part1Line08_Validating(F4806B1_C5_L08, e)
+        ValidateCurrency(F4806B1_C3_L09, e)
+        Part1Line09_Validating(F4806B1_C5_L09, e)
+        ValidateCurrency(F4806B1_C3_L10, e)
+        Part1Line10_Validating(F4806B1_C5_L10, e)
 
         ComputeTotalDistributed()
 
