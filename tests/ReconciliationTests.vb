@@ -183,6 +183,10 @@ Public Class ReconciliationTests
         Dim b1 As frm4806B1 = Open(Of frm4806B1)(Function(m) m.Menu4806B1)
         Assert.Equal(0D, Amount(b1.F4806B1_C1_L01))
         Assert.Equal(0D, Amount(b1.TotalAmountWith))
+        ' Yes to saving keeps a screen that fails its checks open; No closes it.
+        OnUi(Sub() b1.MenuClose.PerformClick())
+        Assert.False(OnUi(Function() b1.IsDisposed))
+        Answer(MsgBoxResult.No)
         OnUi(Sub() b1.MenuClose.PerformClick())
         Dim f As frm48030 = Open(Of frm48030)(Function(m) m.Menu48030)
         Assert.Equal(0D, Amount(f.F48030_C2_L10))

@@ -225,11 +225,15 @@ Partial Public Class frm4806B1
             rptDoc.Database.Tables("qry4806B1").SetDataSource(S_3.Tables(0))
             ' One copy, not collated. Start and end page 0 print every page.
             rptDoc.PrintToPrinter(1, False, 0, 0)
+            rptDoc.Close()
+            rptDoc.Dispose()
 
             ' Page two binds only the form table and the summary, with no entity info.
             rptDoc1.Database.Tables("tblF4806B1").SetDataSource(DS.Tables(0))
             rptDoc1.Database.Tables("qry4806B1").SetDataSource(S_3.Tables(0))
             rptDoc1.PrintToPrinter(1, False, 0, 0)
+            rptDoc1.Close()
+            rptDoc1.Dispose()
 
             cHourglass(False)
         End If
@@ -244,12 +248,11 @@ Partial Public Class frm4806B1
 
         ' Same commit of the pending edit as in cmdCancel.
         BindingContext.Item(DS, FormTable).EndCurrentEdit() 'Check the current status of the form
-        ' Only modified rows trigger the prompt here. Added or deleted rows do not, unlike
-        ' cmdCancel, which checks every kind of change.
-        If DS.HasChanges(DataRowState.Modified) Then
+        ' Added, deleted and modified rows all trigger the prompt, as in cmdCancel.
+        If DS.HasChanges() Then
             If MsgBox(GetTextLanguage("Do you want to save the changes made?", "¿Desea grabar los cambios?"), MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-                ' This path saves without calling ValidateInformation, and the form closes
-                ' whatever the answer.
+                ' If validation fails the form stays open with the edits kept.
+                If Not ValidateInformation() Then Exit Sub
                 SaveChanges()
                 MsgBox(GetTextLanguage("Changes saved succesfully!!!", "¡Cambios guardados exitosamente!"), MsgBoxStyle.Information, GetTextLanguage("Warning", "Aviso al Usuario"))
             End If
