@@ -527,6 +527,8 @@ Trap:
         SaveChanges()
         Dim Spec As New rpt4806B
         PrintReport4806(Spec)
+        Spec.Close()
+        Spec.Dispose()
         cHourglass(False)
 
     End Sub
