@@ -210,7 +210,7 @@ Public Class frm4806Cc
         If Not objBasicInfo.ValidZipCode(PayeeZipCode.Text, strError) Then
             intCounter = intCounter + 1
         End If
-        CEGError.SetError(PayeeZipCodeExt, strError)
+        CEGError.SetError(PayeeZipCode, strError)
 
         ' The SSN text is taken once, before its check. The same value is written back at the end
         ' when every check passes.
