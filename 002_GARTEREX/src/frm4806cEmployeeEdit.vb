@@ -71,12 +71,14 @@ Public Class frm4806cEmployeeEdit
     End Sub
     'Here AmendedDS is equal to: create the variables and columns for the dataset and prepopulate the dataset
     Private Sub cmdContinue_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdContinue.Click
+        If cbxF4806ID.Text.Trim() = "" Then Exit Sub
+
         If rblF480A.Checked = True Then
             AmendedDS = Create_tblF4806cDS("A"c)
             AmendedDS = PopulateDataset(AmendedDS, GenerateSQLStatement("tblF4806Ac", Nothing))
 
-            ' The ID text must convert to Integer. With an empty table the Text is blank and CType
-            ' throws.
+            ' The ID text must convert to Integer. With an empty table the Text is blank, and the
+            ' Sub exits before reaching here.
             Dim objFormA As New frm4806Ac(CType(cbxF4806ID.Text, Integer))
 
             OpenForm(objFormA)
