@@ -250,6 +250,9 @@ Partial Public Class frm499R2cW2c
     ' pages.
     rptW2.PrintToPrinter(1, False, 0, 0)
 
+    rptW2.Close()
+    rptW2.Dispose()
+
     cHourglass(False)
 
   End Sub
@@ -267,6 +270,9 @@ Partial Public Class frm499R2cW2c
     rptW2.Database.Tables(DSW2Print.Tables(0).TableName).SetDataSource(DSW2Print.Tables(0))
 
     rptW2.PrintToPrinter(1, False, 0, 0)
+
+    rptW2.Close()
+    rptW2.Dispose()
 
     cHourglass(False)
 
@@ -288,6 +294,9 @@ Partial Public Class frm499R2cW2c
 
     rptW2.PrintToPrinter(1, False, 0, 0)
 
+    rptW2.Close()
+    rptW2.Dispose()
+
     cHourglass(False)
 
   End Sub
@@ -305,6 +314,9 @@ Partial Public Class frm499R2cW2c
     rptW2.Database.Tables(DSW2Print.Tables(0).TableName).SetDataSource(DSW2Print.Tables(0))
 
     rptW2.PrintToPrinter(1, False, 0, 0)
+
+    rptW2.Close()
+    rptW2.Dispose()
 
     cHourglass(False)
 
@@ -324,6 +336,9 @@ Partial Public Class frm499R2cW2c
     rptW2.Database.Tables(DSW2Print.Tables(0).TableName).SetDataSource(DSW2Print.Tables(0))
 
     rptW2.PrintToPrinter(1, False, 0, 0)
+
+    rptW2.Close()
+    rptW2.Dispose()
 
     cHourglass(False)
 
@@ -369,8 +384,9 @@ Partial Public Class frm499R2cW2c
 
     'Check whether changes need to be saved or not
     If AmendedDS.HasChanges = False Then
-      MsgBox(GetTextLanguage("You have not made any changes. Are you sure you want to save?", "Usted no ha hecho nigun cambio. ¿Está seguro que desea almacenar?"), 4, GetTextLanguage("Warning", "Aviso al Usuario"))
-      Exit Sub
+      If MsgBox(GetTextLanguage("You have not made any changes. Are you sure you want to save?", "Usted no ha hecho nigun cambio. ¿Está seguro que desea almacenar?"), 4, GetTextLanguage("Warning", "Aviso al Usuario")) <> MsgBoxResult.Yes Then
+        Exit Sub
+      End If
     Else
       ' Style 4 gives Yes and No buttons. Only Yes saves and closes. No, or closing the dialog,
       ' keeps the form open with its edits.
