@@ -41,7 +41,7 @@ Public Class frm499R2cW2cEmployee
             Me.Text = "Select Employee to Create Amended"
             lblTitle1.Text = "Select Employee to Create Amended"
             lblSocSec.Text = "Soc.Sec. No."
-            lblname.Text = "Nombre"
+            lblname.Text = "Name"
             cmdCancel.Text = "Cancel"
             cmdContinue.Text = "Continue"
             MenuFile.Text = "File"
