@@ -177,8 +177,10 @@ Public Class ReconciliationTests
     Public Sub SummaryScreensOpenWithZerosAndCloseOnAFileWithNoRows()
         NewCompanyFile()
         Answer()
+        ' A seven-digit company phone is shown as it is stored.
+        ExecuteSQLStatement("UPDATE tblEntityInfo SET CompanyPhone = '5551234'")
         Dim r3 As frm499R3 = Open(Of frm499R3)(Function(m) m.Menu499R3)
-        Assert.Equal("0|0.00|0.00", OnUi(Function() r3.TotalW2.Text & "|" & r3.F499R301.Text & "|" & r3.F499R305.Text))
+        Assert.Equal("0|0.00|0.00|5551234", OnUi(Function() r3.TotalW2.Text & "|" & r3.F499R301.Text & "|" & r3.F499R305.Text & "|" & r3.CompanyPhoneTmp.Text))
         OnUi(Sub() r3.MenuClose.PerformClick())
         Dim b1 As frm4806B1 = Open(Of frm4806B1)(Function(m) m.Menu4806B1)
         Assert.Equal(0D, Amount(b1.F4806B1_C1_L01))

@@ -68,11 +68,15 @@ Public Class frm499R3
 
         ' This runs after the load-time save, so the radio group shows the value just stored.
         BoxOrigAmended.RBLValue = OriginalAmended.Text
-        ' CompanyPhone must hold at least 10 characters, or Substring throws. For example,
-        ' "1234567890" becomes "(123) 456-7890".
-        CompanyPhoneTmp.Text = "(" & CompanyPhone.Text.Substring(0, 3) & ") " & _
-                               CompanyPhone.Text.Substring(3, 3) & "-" & _
-                               CompanyPhone.Text.Substring(6, 4)
+        ' CompanyPhone is formatted only when it holds at least 10 characters, otherwise it is
+        ' shown as stored. For example, "1234567890" becomes "(123) 456-7890".
+        If CompanyPhone.Text.Length >= 10 Then
+            CompanyPhoneTmp.Text = "(" & CompanyPhone.Text.Substring(0, 3) & ") " & _
+                                   CompanyPhone.Text.Substring(3, 3) & "-" & _
+                                   CompanyPhone.Text.Substring(6, 4)
+        Else
+            CompanyPhoneTmp.Text = CompanyPhone.Text
+        End If
 
         If OperClosingDate.Text.Length = 0 Then
             OperClosingDateTMP.Text = ""
