@@ -32,6 +32,7 @@ Public Class frmCopyProtection_Open
                 Open = True
             Else
                 ReturnToCopyRight()
+                Exit Sub
             End If
         End If
 
