@@ -70,6 +70,23 @@ Public Class DataTests
         Assert.Equal(350D, CDec(PopulateDataset(Nothing, qrySummary_F4806B1()).Tables(0).Rows(0)("SumOfF4806Paid01")))
     End Sub
 
+    ' The 499R-3 summary adds every level, also when a W-2 and a first correction hold the same amounts.
+    <Fact>
+    Public Sub ReconciliationSummaryCountsLevelsWithTheSameAmounts()
+        NewCompanyFile()
+        Dim w2 As DataSet = PopulateDataset(Create_tblF499R2W2DS(), GenerateSQLStatement("tblF499R2W2"))
+        NewRow(w2, "Surname", "RIVERA", "Wages", 1000D)
+        NewRow(w2, "Surname", "TORRES", "Wages", 1000D)
+        UpdateDataset(w2, "tblF499R2W2")
+        Dim corrected As DataSet = PopulateDataset(Create_tblF499R2W2cDS(1), GenerateSQLStatement("tblF499R2cW2c1"))
+        NewRow(corrected, "F499R2W2ID", LookUpValue("F499R2W2ID", "tblF499R2W2", "Surname='RIVERA'"), "Wages", 1000D)
+        UpdateDataset(corrected, "tblF499R2cW2c1")
+
+        Dim summary As DataRow = PopulateDataset(Nothing, "SELECT * FROM qrySummary_F499R3").Tables(0).Rows(0)
+        Assert.Equal(2, CInt(summary("TotalW2")))
+        Assert.Equal(2000D, CDec(summary("TotalWages")))
+    End Sub
+
     <Fact>
     Public Sub ComboBoxNamesJoinAsJetDoesWithNullParts()
         NewCompanyFile()

@@ -227,8 +227,8 @@ Module modQueryDefinitions
         ' Each of the three parts returns one row with the same nine columns in the same order.
         ' UNION pairs columns by position, so a column added to one part must be added to all
         ' three in the same place.
-        Return "CREATE PROCEDURE qryF499R2W2Summary_Union AS SELECT * FROM qryF499R2W2Summary_NoCorr UNION " & _
-               "SELECT * FROM qryF499R2W2Summary_FirstCorr UNION SELECT * FROM qryF499R2W2Summary_SecondCorr"
+        Return "CREATE PROCEDURE qryF499R2W2Summary_Union AS SELECT * FROM qryF499R2W2Summary_NoCorr UNION ALL " & _
+               "SELECT * FROM qryF499R2W2Summary_FirstCorr UNION ALL SELECT * FROM qryF499R2W2Summary_SecondCorr"
     End Function
 
     Public Function qrySummary_F499R3() As String
