@@ -104,6 +104,7 @@ Module modUtilities
             ds.AcceptChanges()
             CloseConnection()
         Catch ex As SystemException
+            CloseConnection()
             MsgBox("Error trying to update source tables!!! Error Description: " & ex.Message, 16, "Warning")
         End Try
     End Sub
@@ -200,11 +201,12 @@ Module modUtilities
         '
         'Collect application path from the local machine's registry key
         RegPath = "SOFTWARE\\Sample Labs Ltd. ®\\Programa W-2 e Informativas " & PayYear & " ©"
-        Reg = Registry.LocalMachine.OpenSubKey(RegPath, True)
+        Reg = Registry.LocalMachine.OpenSubKey(RegPath, False)
         If Reg Is Nothing Then
             GetApplicationPath = ""
         Else
             GetApplicationPath = Reg.GetValue("Program Directory")
+            Reg.Close()
         End If
 
     End Function
@@ -565,15 +567,17 @@ Module modUtilities
         Dim strXMLKey, strFormType As String
 
         FileOpen(1, FilePath, OpenMode.Input, OpenAccess.Read)
-        Dim objEncrypt As New EncryptString(modUtilities.CEGKey)
+        Try
+            Dim objEncrypt As New EncryptString(modUtilities.CEGKey)
 
-        'Collect the XMLKey from the PRINT statement and the FormType
-        strXMLKey = LineInput(1)
-        strFormType = LineInput(1)
+            'Collect the XMLKey from the PRINT statement and the FormType
+            strXMLKey = LineInput(1)
+            strFormType = LineInput(1)
 
-        strFormType = objEncrypt.DecryptData(strFormType)
-
-        FileClose(1)
+            strFormType = objEncrypt.DecryptData(strFormType)
+        Finally
+            FileClose(1)
+        End Try
 
         XMLKey = strXMLKey
         FormType = strFormType
@@ -698,6 +702,7 @@ Module modUtilities
 
         CloseConnection()
 
+        If ds.Tables(0).Rows.Count = 0 Then Return Nothing
         Return ds.Tables(0).Rows(0).Item(FieldName)
     End Function
 
