@@ -275,16 +275,22 @@ Partial Public Class frm4806B
                 ReportViewer.Database.Tables("tbl4806X").SetDataSource(Spec4806Rec.Tables(0))
                 ReportViewer.Database.Tables("tblEntityInfo").SetDataSource(DSComp.Tables(0))
                 ReportViewer.PrintToPrinter(1, False, 0, 0)
+                ReportViewer.Close()
+                ReportViewer.Dispose()
             Case "2"
                 Dim ReportViewer As New rpt4806BDup
                 ReportViewer.Database.Tables("tbl4806X").SetDataSource(Spec4806Rec.Tables(0))
                 ReportViewer.Database.Tables("tblEntityInfo").SetDataSource(DSComp.Tables(0))
                 ReportViewer.PrintToPrinter(1, False, 0, 0)
+                ReportViewer.Close()
+                ReportViewer.Dispose()
             Case "3"
                 Dim ReportViewer As New rpt4806CDup
                 ReportViewer.Database.Tables("tbl4806X").SetDataSource(Spec4806Rec.Tables(0))
                 ReportViewer.Database.Tables("tblEntityInfo").SetDataSource(DSComp.Tables(0))
                 ReportViewer.PrintToPrinter(1, False, 0, 0)
+                ReportViewer.Close()
+                ReportViewer.Dispose()
         End Select
     End Sub
 
@@ -683,6 +689,8 @@ Partial Public Class frm4806B
                 ReportViewer.Database.Tables(0).SetDataSource(DS.Tables(0))
                 ReportViewer.Database.Tables(1).SetDataSource(DS3.Tables(0))
                 ReportViewer.PrintToPrinter(1, False, 0, 0)
+                ReportViewer.Close()
+                ReportViewer.Dispose()
 
             End If
 

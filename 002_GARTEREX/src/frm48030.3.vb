@@ -191,9 +191,13 @@ Partial Public Class frm48030
 
         ' Prints one copy, not collated. A start and end page of 0 prints every page.
         RPT48030P1.PrintToPrinter(1, False, 0, 0)
+        RPT48030P1.Close()
+        RPT48030P1.Dispose()
         ' The second page is fed only the return table.
         RPT48030P2.Database.Tables("tblF48030").SetDataSource(DS.Tables(0))
         RPT48030P2.PrintToPrinter(1, False, 0, 0)
+        RPT48030P2.Close()
+        RPT48030P2.Dispose()
         cHourglass(False)
     End Sub
 

@@ -152,6 +152,8 @@ Public Class frm4805
             rpt4805.Database.Tables("tblEntityInfo").SetDataSource(dsEntInfo.Tables(0))
 
             rpt4805.PrintToPrinter(1, False, 0, 0)
+            rpt4805.Close()
+            rpt4805.Dispose()
         End If
 
         cHourglass(False)

@@ -539,6 +539,8 @@ ValidateCurrency_Err:
                         Rpt4806A.Database.Tables("tblEntityInfo").SetDataSource(DSComp.Tables(0))
                         ' One copy, not collated. Start and end page 0 print all pages.
                         Rpt4806A.PrintToPrinter(1, False, 0, 0)
+                        Rpt4806A.Close()
+                        Rpt4806A.Dispose()
                     End If
 
                 Case "2"
@@ -560,6 +562,8 @@ ValidateCurrency_Err:
                         Rpt4806B.Database.Tables("tbl4806X").SetDataSource(DS4806.Tables(0))       ' TblF4806X - Form 4806A,B,C
                         Rpt4806B.Database.Tables("tblEntityInfo").SetDataSource(DSComp.Tables(0))
                         Rpt4806B.PrintToPrinter(1, False, 0, 0)
+                        Rpt4806B.Close()
+                        Rpt4806B.Dispose()
                     End If
 
                 Case "3"
@@ -581,6 +585,8 @@ ValidateCurrency_Err:
                         Rpt4806C.Database.Tables("tbl4806X").SetDataSource(DS4806.Tables(0))       ' TblF4806X - Form 4806A,B,C
                         Rpt4806C.Database.Tables("tblEntityInfo").SetDataSource(DSComp.Tables(0))
                         Rpt4806C.PrintToPrinter(1, False, 0, 0)
+                        Rpt4806C.Close()
+                        Rpt4806C.Dispose()
                     End If
 
             End Select
@@ -937,6 +943,8 @@ F4806Paid01.Validating, F4806Paid02.Validating, F4806Paid03.Validating, F4806Pai
                     rpt4806.Database.Tables(0).SetDataSource(DS.Tables(0))   'DS = 4806 Dataset
                     rpt4806.Database.Tables(1).SetDataSource(DSComp.Tables(0))
                     rpt4806.PrintToPrinter(1, False, 0, 0)
+                    rpt4806.Close()
+                    rpt4806.Dispose()
                 End If
             End If
         End If

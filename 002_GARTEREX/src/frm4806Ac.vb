@@ -389,6 +389,8 @@ SomeError:
                     Report4806.Database.Tables("tblEntityInfo").SetDataSource(DSCompany.Tables(0))
 
                     Report4806.PrintToPrinter(1, False, 0, 0)
+                    Report4806.Close()
+                    Report4806.Dispose()
 
                 Case "2"
                     Dim Report4806 As New rpt4806B
@@ -405,6 +407,8 @@ SomeError:
                     Report4806.Database.Tables("tblEntityInfo").SetDataSource(DSCompany.Tables(0))
 
                     Report4806.PrintToPrinter(1, False, 0, 0)
+                    Report4806.Close()
+                    Report4806.Dispose()
 
                 Case "3"
                     Dim Report4806 As New rpt4806C
@@ -422,6 +426,8 @@ SomeError:
                     Report4806.Database.Tables("tblEntityInfo").SetDataSource(DSCompany.Tables(0))
 
                     Report4806.PrintToPrinter(1, False, 0, 0)
+                    Report4806.Close()
+                    Report4806.Dispose()
 
             End Select
 
@@ -513,6 +519,8 @@ SomeError:
             SaveChanges()
             Dim Report4806 As New rpt4806A
             PrintReport4806(Report4806)
+            Report4806.Close()
+            Report4806.Dispose()
 
             cHourglass(False)
         End If
@@ -622,6 +630,8 @@ SomeError:
             Report4806.Database.Tables("tblEntityInfo").SetDataSource(DSComp.Tables(0))
 
             Report4806.PrintToPrinter(1, False, 0, 0)
+            Report4806.Close()
+            Report4806.Dispose()
 
             cHourglass(False)
 

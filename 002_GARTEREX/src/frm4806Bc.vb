@@ -458,6 +458,8 @@ Trap:
                 SpecB4806.Database.Tables("tbl4806X").SetDataSource(Spec4806RecA.Tables(0))
                 SpecB4806.Database.Tables("tblEntityInfo").SetDataSource(DSComp.Tables(0))
                 SpecB4806.PrintToPrinter(1, False, 0, 0)
+                SpecB4806.Close()
+                SpecB4806.Dispose()
             Case 2
                 Dim SpecB4806 As New rpt4806B
                 ThisPDV.Value = True
@@ -466,6 +468,8 @@ Trap:
                 SpecB4806.Database.Tables("tbl4806X").SetDataSource(AmendedDS.Tables(0))
                 SpecB4806.Database.Tables("tblEntityInfo").SetDataSource(DSComp.Tables(0))
                 SpecB4806.PrintToPrinter(1, False, 0, 0)
+                SpecB4806.Close()
+                SpecB4806.Dispose()
             Case 3
                 Dim SpecB4806 As New rpt4806C
                 Spec4806RecC = Create_tblF4806cDS("C"c)
@@ -476,6 +480,8 @@ Trap:
                 SpecB4806.Database.Tables("tbl4806X").SetDataSource(Spec4806RecC.Tables(0))
                 SpecB4806.Database.Tables("tblEntityInfo").SetDataSource(DSComp.Tables(0))
                 SpecB4806.PrintToPrinter(1, False, 0, 0)
+                SpecB4806.Close()
+                SpecB4806.Dispose()
         End Select
         cHourglass(False)
     End Function
@@ -619,6 +625,8 @@ Trap:
         Spec.Database.Tables("tbl4806X").SetDataSource(Spec4806Rec.Tables(0))
         Spec.Database.Tables("tblEntityInfo").SetDataSource(DSComp.Tables(0))
         Spec.PrintToPrinter(1, False, 0, 0)
+        Spec.Close()
+        Spec.Dispose()
         cHourglass(False)
 
     End Sub

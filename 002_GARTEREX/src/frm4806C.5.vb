@@ -96,6 +96,8 @@ Partial Public Class frm4806C
                         F4806ARep.Database.Tables("tbl4806X").SetDataSource(F4806Rec.Tables(0))
                         F4806ARep.Database.Tables("tblEntityInfo").SetDataSource(DSComp.Tables(0))
                         F4806ARep.PrintToPrinter(1, False, 0, 0)
+                        F4806ARep.Close()
+                        F4806ARep.Dispose()
                     End If
 
                 Case 2
@@ -111,6 +113,8 @@ Partial Public Class frm4806C
                         F4806BRep.Database.Tables("tbl4806X").SetDataSource(F4806Rec.Tables(0))
                         F4806BRep.Database.Tables("tblEntityInfo").SetDataSource(DSComp.Tables(0))
                         F4806BRep.PrintToPrinter(1, False, 0, 0)
+                        F4806BRep.Close()
+                        F4806BRep.Dispose()
                     End If
 
                 ' 480.6C prints from this form's own DS instead of querying again. That is why
@@ -125,6 +129,8 @@ Partial Public Class frm4806C
                         F4806CRep.Database.Tables("tbl4806X").SetDataSource(DS.Tables(0))
                         F4806CRep.Database.Tables("tblEntityInfo").SetDataSource(DSComp.Tables(0))
                         F4806CRep.PrintToPrinter(1, False, 0, 0)
+                        F4806CRep.Close()
+                        F4806CRep.Dispose()
                     End If
             End Select
             cHourglass(False)
@@ -181,18 +187,24 @@ Partial Public Class frm4806C
                 F4806ADup.Database.Tables("tbl4806X").SetDataSource(Spec4806Rec.Tables(0))
                 F4806ADup.Database.Tables("tblEntityInfo").SetDataSource(DSComp.Tables(0))
                 F4806ADup.PrintToPrinter(1, False, 0, 0)
+                F4806ADup.Close()
+                F4806ADup.Dispose()
 
             Case 2
                 Dim F4806BDup As New rpt4806BDup
                 F4806BDup.Database.Tables("tbl4806X").SetDataSource(Spec4806Rec.Tables(0))
                 F4806BDup.Database.Tables("tblEntityInfo").SetDataSource(DSComp.Tables(0))
                 F4806BDup.PrintToPrinter(1, False, 0, 0)
+                F4806BDup.Close()
+                F4806BDup.Dispose()
 
             Case 3
                 Dim F4806CDup As New rpt4806CDup
                 F4806CDup.Database.Tables("tbl4806X").SetDataSource(Spec4806Rec.Tables(0))
                 F4806CDup.Database.Tables("tblEntityInfo").SetDataSource(DSComp.Tables(0))
                 F4806CDup.PrintToPrinter(1, False, 0, 0)
+                F4806CDup.Close()
+                F4806CDup.Dispose()
         End Select
 
     End Sub
@@ -528,6 +540,8 @@ Partial Public Class frm4806C
                     F4806CRep.Database.Tables(0).SetDataSource(DS.Tables(0))
                     F4806CRep.Database.Tables(1).SetDataSource(EntityDS.Tables(0))
                     F4806CRep.PrintToPrinter(1, False, 0, 0)
+                    F4806CRep.Close()
+                    F4806CRep.Dispose()
                 End If
             End If
         End If

@@ -571,6 +571,8 @@ errHnd:
                     rpt4806AC.Database.Tables("tblEntityInfo").SetDataSource(DSEntity.Tables(0))
 
                     rpt4806AC.PrintToPrinter(1, False, 0, 0)
+                    rpt4806AC.Close()
+                    rpt4806AC.Dispose()
                 Case "2"
                     rpt4806BC = New rpt4806B
                     DSRpt = Create_tblF4806cDS("B")
@@ -585,6 +587,8 @@ errHnd:
                     rpt4806BC.Database.Tables("tblEntityInfo").SetDataSource(DSEntity.Tables(0))
 
                     rpt4806BC.PrintToPrinter(1, False, 0, 0)
+                    rpt4806BC.Close()
+                    rpt4806BC.Dispose()
                 Case "3"
                     rpt4806CC = New rpt4806C
 
@@ -598,6 +602,8 @@ errHnd:
                     rpt4806CC.Database.Tables("tblEntityInfo").SetDataSource(DSEntity.Tables(0))
 
                     rpt4806CC.PrintToPrinter(1, False, 0, 0)
+                    rpt4806CC.Close()
+                    rpt4806CC.Dispose()
             End Select
 
             cHourglass(False)
@@ -710,6 +716,8 @@ errHnd:
             rpt4806AC = New rpt4806C()
 
             PrintReport4806(rpt4806AC)
+            rpt4806AC.Close()
+            rpt4806AC.Dispose()
 
             cHourglass(False)
 
@@ -822,6 +830,8 @@ errHnd:
             rptAgentCopy.Database.Tables("tblEntityInfo").SetDataSource(DSComp.Tables(0))
 
             rptAgentCopy.PrintToPrinter(1, False, 0, 0)
+            rptAgentCopy.Close()
+            rptAgentCopy.Dispose()
 
             cHourglass(False)
 

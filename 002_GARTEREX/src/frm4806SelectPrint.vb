@@ -182,6 +182,8 @@ Public Class frm4806SelectPrint
                     crReportA.Database.Tables(0).SetDataSource(Spec4806Rec.Tables(0))
                     crReportA.Database.Tables(1).SetDataSource(DSComp.Tables(0))
                     crReportA.PrintToPrinter(1, False, 0, 0)
+                    crReportA.Close()
+                    crReportA.Dispose()
                     Dim frm4806A As New frm4806A
                     OpenForm(frm4806A)
                 Else
@@ -189,6 +191,8 @@ Public Class frm4806SelectPrint
                     crReportADUP.Database.Tables(0).SetDataSource(Spec4806Rec.Tables(0))
                     crReportADUP.Database.Tables(1).SetDataSource(DSComp.Tables(0))
                     crReportADUP.PrintToPrinter(1, False, 0, 0)
+                    crReportADUP.Close()
+                    crReportADUP.Dispose()
                     Dim frm4806A As New frm4806A
                     OpenForm(frm4806A)
                 End If
@@ -198,6 +202,8 @@ Public Class frm4806SelectPrint
                     crReportB.Database.Tables(0).SetDataSource(Spec4806Rec.Tables(0))
                     crReportB.Database.Tables(1).SetDataSource(DSComp.Tables(0))
                     crReportB.PrintToPrinter(1, False, 0, 0)
+                    crReportB.Close()
+                    crReportB.Dispose()
                     Dim frm4806B As New frm4806B
                     OpenForm(frm4806B)
                 Else
@@ -205,6 +211,8 @@ Public Class frm4806SelectPrint
                     crReportBDUP.Database.Tables(0).SetDataSource(Spec4806Rec.Tables(0))
                     crReportBDUP.Database.Tables(1).SetDataSource(DSComp.Tables(0))
                     crReportBDUP.PrintToPrinter(1, False, 0, 0)
+                    crReportBDUP.Close()
+                    crReportBDUP.Dispose()
                     Dim frm4806B As New frm4806B
                     OpenForm(frm4806B)
                 End If
@@ -214,6 +222,8 @@ Public Class frm4806SelectPrint
                     crReportC.Database.Tables(0).SetDataSource(Spec4806Rec.Tables(0))
                     crReportC.Database.Tables(1).SetDataSource(DSComp.Tables(0))
                     crReportC.PrintToPrinter(1, False, 0, 0)
+                    crReportC.Close()
+                    crReportC.Dispose()
                     Dim frm4806C As New frm4806C
                     OpenForm(frm4806C)
                 Else
@@ -221,6 +231,8 @@ Public Class frm4806SelectPrint
                     crReportCDUP.Database.Tables(0).SetDataSource(Spec4806Rec.Tables(0))
                     crReportCDUP.Database.Tables(1).SetDataSource(DSComp.Tables(0))
                     crReportCDUP.PrintToPrinter(1, False, 0, 0)
+                    crReportCDUP.Close()
+                    crReportCDUP.Dispose()
                     Dim frm4806C As New frm4806C
                     OpenForm(frm4806C)
                 End If

@@ -112,6 +112,8 @@ Partial Public Class frm499R2W2
         rpt.Database.Tables(FormTable).SetDataSource(DS.Tables(0))
         ' This prints one copy, uncollated. Start and end page 0 mean all pages.
         rpt.PrintToPrinter(1, False, 0, 0)
+        rpt.Close()
+        rpt.Dispose()
     End Sub
 
     Private Sub PrintCopyEmployer()
@@ -125,6 +127,8 @@ Partial Public Class frm499R2W2
         ' nothing or a stale record is printed.
         rpt.Database.Tables(FormTable).SetDataSource(SpecW2Rec.Tables(0))
         rpt.PrintToPrinter(1, False, 0, 0)
+        rpt.Close()
+        rpt.Dispose()
     End Sub
 
     Private Sub PrintCopySocSec()
@@ -138,6 +142,8 @@ Partial Public Class frm499R2W2
         ' FilteredRecordToPrint must have filled.
         rpt.Database.Tables(FormTable).SetDataSource(SpecW2Rec.Tables(0))
         rpt.PrintToPrinter(1, False, 0, 0)
+        rpt.Close()
+        rpt.Dispose()
     End Sub
 
     Private Sub FilteredRecordToPrint()

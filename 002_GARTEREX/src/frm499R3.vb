@@ -338,6 +338,8 @@ ErrorHandler:
             rpt499R_3.Database.Tables("tblF499R3").SetDataSource(DS.Tables(0))
             ' This prints one uncollated copy. Pages 0 to 0 mean all pages.
             rpt499R_3.PrintToPrinter(1, False, 0, 0)
+            rpt499R_3.Close()
+            rpt499R_3.Dispose()
 
         End If
     End Sub

@@ -95,6 +95,8 @@ Public Class frmW2SelectPrint
         rpt.Database.Tables("tblEntityInfo").SetDataSource(DSComp.Tables(0))
         rpt.Database.Tables(FormTable).SetDataSource(SpecW2Rec.Tables(0))
         rpt.PrintToPrinter(1, False, 0, 0)
+        rpt.Close()
+        rpt.Dispose()
     End Sub
 
 End Class
