@@ -243,13 +243,13 @@ Partial Public Class frm4806C
         Dim tblAnexDS As DataSet
         Select Case FormType
             Case "A"
-                PopulateDatasetRpt(tblAnexDS, GenerateSQLStatement("tblF4806A", Nothing))
+                tblAnexDS = PopulateDatasetRpt(Create_tblF4806DS("A"), GenerateSQLStatement("tblF4806A", Nothing))
                 frm.rpt = New rpt4806ADup
             Case "B"
-                PopulateDatasetRpt(tblAnexDS, GenerateSQLStatement("tblF4806B", Nothing))
+                tblAnexDS = PopulateDatasetRpt(Create_tblF4806DS("B"), GenerateSQLStatement("tblF4806B", Nothing))
                 frm.rpt = New rpt4806BDup
             Case "C"
-                PopulateDatasetRpt(tblAnexDS, GenerateSQLStatement("tblF4806C", Nothing))
+                tblAnexDS = PopulateDatasetRpt(Create_tblF4806DS("C"), GenerateSQLStatement("tblF4806C", Nothing))
                 frm.rpt = New rpt4806CDup
         End Select
         frm.MdiParent = frmMain
