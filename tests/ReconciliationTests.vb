@@ -194,6 +194,7 @@ Public Class ReconciliationTests
         Assert.Equal(0D, Amount(f.F48030_C2_L10))
         Assert.Equal(0D, Amount(f.TotalAmountPaid))
         Assert.Equal(78, OnUi(Function() f.CodeTMP.Items.Count))
+        Answer(MsgBoxResult.No)
         OnUi(Sub() f.Menu_Cerrar.PerformClick())
         Assert.True(OnUi(Function() r3.IsDisposed AndAlso b1.IsDisposed AndAlso f.IsDisposed))
     End Sub

@@ -206,6 +206,8 @@ Partial Public Class frm48030
         ' Modified rows and added rows trigger the prompt.
         If DS.HasChanges(DataRowState.Modified Or DataRowState.Added) Then
             If MsgBox(GetTextLanguage("Do you want to save the changes made?", "¿Desea grabar los cambios?"), MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+                ' If validation fails the form stays open with the edits kept.
+                If Not ValidateInformation() Then Exit Sub
                 SaveChanges()
                 MsgBox(GetTextLanguage("Changes saved succesfully!!!", "¡Cambios guardados exitosamente!"), MsgBoxStyle.Information, GetTextLanguage("Warning", "Aviso al Usuario"))
             End If
