@@ -151,7 +151,7 @@ Partial Public Class frm4806C
         If Not ObjBasicVal.ValidZipCode(PayeeZipCode.Text, ErrMessage) Then
             FoundErrors = FoundErrors + 1
         End If
-        CEGError.SetError(PayeeZipCodeExt, ErrMessage)
+        CEGError.SetError(PayeeZipCode, ErrMessage)
         ErrMessage = ""
 
         ' Validation for PayeeSocialSecurity
