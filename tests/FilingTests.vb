@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-' Electronic filing (issue 10): the 480.6 disk files and Internet send, the W-2PR file, and the
+' Electronic filing: the 480.6 disk files and Internet send, the W-2PR file, and the
 ' fixed-width field rules these files rest on.
 Public Class FilingTests
 

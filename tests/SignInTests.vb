@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-' Sign-in, the company file and the main menu (issue 4): a new file through the forms, opening it
+' Sign-in, the company file and the main menu: a new file through the forms, opening it
 ' again after a restart, wrong PINs, the one edit of the company information, the data folder.
 Public Class SignInTests
 
