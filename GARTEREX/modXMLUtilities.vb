@@ -1,5 +1,5 @@
 ' A module, so that its class is reached both as modXMLUtilities.EncryptXMLDocument
-' (frm4806B.4.vb, frm4806SelectPrint.vb) and by its bare name (frm4806C.4.vb). The screens only
+' (frm4806B.Records.vb, frm4806SelectPrint.vb) and by its bare name (frm4806C.Records.vb). The screens only
 ' create it; it holds nothing more.
 Module modXMLUtilities
     Public Class EncryptXMLDocument
