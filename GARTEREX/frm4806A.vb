@@ -886,6 +886,7 @@ F4806Paid01.Validating, F4806Paid02.Validating, F4806Paid03.Validating, F4806Pai
     Private Sub Specific4806B_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Specific4806B.Click
         Dim DS4806 As DataSet
         DS4806 = Create_tblF4806DS("B")
+        PopulateDatasetRpt(DS4806, GenerateSQLStatement("tblF4806B"))
         If TableEmpty(DS4806) = True Then
             MsgBox(GetTextLanguage("You don't have employees for this Form", "Usted no tiene empleados para este formulario."), , GetTextLanguage("Warning", "Aviso al usuario"))
             Exit Sub
@@ -899,6 +900,7 @@ F4806Paid01.Validating, F4806Paid02.Validating, F4806Paid03.Validating, F4806Pai
     Private Sub Specific4806C_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Specific4806C.Click
         Dim DS4806 As DataSet
         DS4806 = Create_tblF4806DS("C")
+        PopulateDatasetRpt(DS4806, GenerateSQLStatement("tblF4806C"))
         If TableEmpty(DS4806) = True Then
             MsgBox(GetTextLanguage("You don't have employees for this Form", "Usted no tiene empleados para este formulario."), , GetTextLanguage("Warning", "Aviso al usuario"))
             Exit Sub

@@ -155,8 +155,10 @@ Partial Public Class frm4806C
         ErrMessage = ""
 
         ' Validation for PayeeSocialSecurity
+        ' The typed SSN is already in the shown row, so a new record is checked against every row
+        ' and a shown record against the other rows only.
         Dim field1 As String = PayeeSocialSecurity.Text
-        If Not ObjBasicVal.ValidSocialSecurityNo4806C(field1, ErrMessage, IIf(field1 <> PayeeSocialSecurity.Text, DS.Tables(FormTable), Nothing), PayeeSocialSecurity.Name) Then
+        If Not ObjBasicVal.ValidSocialSecurityNo4806C(field1, ErrMessage, If(cmdSave.Visible, DS.Tables(FormTable), New DataView(DS.Tables(FormTable), PrimaryKey & " <> " & F4806ID.Text, "", DataViewRowState.CurrentRows).ToTable()), PayeeSocialSecurity.Name) Then
             FoundErrors = FoundErrors + 1
         End If
         CEGError.SetError(PayeeSocialSecurity, ErrMessage)

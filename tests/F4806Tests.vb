@@ -169,6 +169,33 @@ Public Class F4806Tests
         Assert.Contains("PayeeName=" & Ana, text)
     End Sub
 
+    ' 480.6A's Print menu also offers the 480.6B and 480.6C payees for a specific print.
+    <Theory, InlineData("B"), InlineData("C")>
+    Public Sub SpecificPrintFrom480_6AOffersTheOtherFormsPayees(ByVal x As String)
+        OnUi(Sub() EnterTwo(x).Dispose())
+        Answer()
+        Dim f As Form = FromMenu("Menu4806A", "frm4806A")
+        Menu(f, "Specific4806" & x)
+        Assert.Empty(Messages)
+        Assert.NotNull(Shown("frm4806SelectPrint"))
+    End Sub
+
+    ' A payee SSN that another record holds is refused, on a new record and on a changed one.
+    <Theory, InlineData("A"), InlineData("B"), InlineData("C")>
+    Public Sub DuplicateSSNIsRefused(ByVal x As String)
+        Dim f As Form = EnterTwo(x)
+        Menu(f, "MenuCreateNew")
+        Type(f, AnaSSN, "PEDRO PEREZ", "100")
+        Press(f, "cmdSave")
+        Press(f, "cmdCancel")
+        Press(f, "cmdFirst")
+        Type(f, AnaSSN, Luis, "900")
+        Press(f, "cmdNext")
+        Dim box As Control = f.Controls(If(x = "C", "PayeeSocialSecurity", "SocCont3"))
+        Assert.Equal("Este número de seguro social ya existe.", OnUi(Function() DirectCast(Part(f, "CEGError"), ErrorProvider).GetError(box)))
+        Assert.Equal({Luis & "|900", Ana & "|1500"}, Stored("tblF4806" & x))
+    End Sub
+
     <Theory, InlineData("A"), InlineData("B"), InlineData("C")>
     Public Sub FiledPayeeIsAmendedFoundChangedAndPrintedAsAmended(ByVal x As String)
         Dim f As Form = EnterTwo(x)
