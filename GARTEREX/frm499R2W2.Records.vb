@@ -300,7 +300,7 @@ Partial Public Class frm499R2W2
             SocCony3.Text = ""
         End If
         ' Option Strict is off, so the text is compared to 1 and 2 as numbers. Any other value
-        ' leaves both radio buttons as they are.
+        ' clears both radio buttons, so the previous record's choice is not shown or saved here.
         Select Case CivilStatus.Text
             Case 1
                 rb1.Checked = True
@@ -308,6 +308,8 @@ Partial Public Class frm499R2W2
                 rb2.Checked = True
             Case Else
                 'Not married, divorced, single or widow(er)
+                rb1.Checked = False
+                rb2.Checked = False
         End Select
     End Sub
     ''' <summary>

@@ -164,6 +164,24 @@ Public Class W2Tests
         Assert.Equal("581", OnUi(Function() W2.SocCont1.Text))
     End Sub
 
+    ' A stored civil status other than 1 or 2 shows neither button, so moving on asks for one and
+    ' does not write the status of the employee shown before.
+    <Fact>
+    Public Sub OtherCivilStatusShowsNoChoice()
+        OpenW2()
+        Enter("ANA", "RIVERA", "581000001", "30000")
+        Enter("LUIS", "TORRES", "581000002", "20000")
+        Assert.True(OnUi(Function() ExecuteSQLStatement("UPDATE tblF499R2W2 SET CivilStatus='3' WHERE Surname='TORRES'")))
+        OnUi(Sub() W2.Dispose())
+        OpenW2()
+        Click(W2.cmdFirst)
+        Click(W2.cmdNext)
+        Assert.StartsWith("TORRES|", Shown())
+        Click(W2.cmdPrev)
+        Assert.Equal(GetTextLanguage("Please include the civil status.", "Favor de incluir el estado civil."), OnUi(Function() W2.CEGError.GetError(W2.CivilStatusBox)))
+        Assert.Equal("3", Stored("SELECT CivilStatus FROM tblF499R2W2 WHERE Surname='TORRES'").Rows(0)(0))
+    End Sub
+
     ' The one rendering of report printed since before was taken.
     Private Shared Function Printed(ByVal report As String, ByVal before As List(Of String)) As String
         Dim found As List(Of String) = PrintFiles(report).FindAll(Function(p) Not before.Contains(p))
